@@ -1,0 +1,4 @@
+Partial Class UcCommonCompleteHuman
+    Inherits System.Windows.Forms.UserControl
+
+End Class

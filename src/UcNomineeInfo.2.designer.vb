@@ -1,0 +1,53 @@
+Partial Class UcNomineeInfo
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents txtSubject1 As PeltaFen.TextBoxEx
+    Friend WithEvents txtSubject2 As PeltaFen.TextBoxEx
+    Friend WithEvents lblSubject1 As PeltaFen.TextBoxEx
+    Friend WithEvents txtSubHeading As PeltaFen.TextBoxEx
+    Friend WithEvents txtAddress As PeltaFen.TextBoxEx
+    Friend WithEvents txtPostalCode As PeltaFen.TextBoxEx
+    Friend WithEvents txtEmail As PeltaFen.TextBoxEx
+    Friend WithEvents txtIdCard As PeltaFen.TextBoxEx
+    Friend WithEvents txtMobilePhone As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkTitle5 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkTitle4 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkTitle3 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkTitle2 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkUnit5 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkUnit4 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkUnit3 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkUnit2 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkPlace5 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkPlace4 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkPlace3 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkPlace2 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkStarted5 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkStarted4 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkStarted3 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkStarted2 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkStarted1 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkPlace1 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkUnit1 As PeltaFen.TextBoxEx
+    Friend WithEvents txtWorkTitle1 As PeltaFen.TextBoxEx
+    Friend WithEvents txtParttimeJob As PeltaFen.TextBoxEx
+    Friend WithEvents txtName As PeltaFen.TextBoxEx
+    Friend WithEvents lblFinalEducation As System.Windows.Forms.Label
+    Friend WithEvents lblTitle As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Panel42 As System.Windows.Forms.Panel
+    Friend WithEvents txtReviewGroup As PeltaFen.TextBoxEx
+    Friend WithEvents lblReviewGroup As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Panel44 As System.Windows.Forms.Panel
+    Friend WithEvents txtWorkEnding3 As PeltaFen.TextBoxEx
+    Friend WithEvents Panel46 As System.Windows.Forms.Panel
+    Friend WithEvents txtWorkEnding5 As PeltaFen.TextBoxEx
+    Friend WithEvents Panel47 As System.Windows.Forms.Panel
+    Friend WithEvents txtWorkEnding4 As PeltaFen.TextBoxEx
+    Friend WithEvents Panel43 As System.Windows.Forms.Panel
+End Class
