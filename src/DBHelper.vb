@@ -24,6 +24,17 @@ Module DBHelper
             MsgBox("获取数据失败：请检查base.db文件是否和文档在同一目录下", , "提示")
         End Try
     End Sub
+    ''' <summary>
+    ''' Opens the connection unless it is open already; False when base.db cannot be opened.
+    ''' </summary>
+    Public Function doOpenConn() As Boolean
+        GetConn()
+        If conn.State = ConnectionState.Open Then
+            Return True
+        End If
+        OpenConn()
+        Return conn.State = ConnectionState.Open
+    End Function
     Public Sub CloseConn()
         conn.Close()
     End Sub

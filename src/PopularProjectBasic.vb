@@ -6,6 +6,13 @@ Imports System.Text.RegularExpressions
 Public Class PopularProjectBasic
     Inherits ProjectBasicInfo
 
+    Public Property DistributionUnit As String '发行单位
+    Public Property Revision As String '版次
+    Public Property CumulativeAmount As String '累计发行量
+    Public Property WordCount As String '字数
+    Public Property CumulativeImpression As String '累计印数
+    Public Property IssueVolume As String '发行册数
+
     Public Function GetBeanByWord(ByRef checkInfoList As List(Of String), ByVal docType As String) As PopularProjectBasic
         Dim bean As PopularProjectBasic = New PopularProjectBasic
         ' These bookmarks are read before and apart from the database, so they are filled even

@@ -129,7 +129,7 @@ Public Class UcProposerInfo
 
     End Sub
 
-    Public Function GetRowsCount() As Integer
+    Public Function GetRowsCount() As Integer Implements IUserControl.GetRowsCount
 
         ' This is the count from the last init, not the current number of grid rows.
         Return initRowsCount

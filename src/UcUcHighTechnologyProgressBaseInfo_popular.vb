@@ -106,7 +106,7 @@ Public Class UcUcHighTechnologyProgressBaseInfo_popular
                     Dim arrStr() As String = sourceCode.Split(","c)
 
                     Dim str_source As String = ""
-                    For Each str In arrStr
+                    For Each str As String In arrStr
                         str_source += str + "-" + getSourceName(str) + ";"
                     Next
                     txtSource.Text = str_source

@@ -435,4 +435,110 @@ Module UtilsModule
         End If
         Return Encoding.Unicode.GetString(bytes, 0, i)
     End Function
+
+    Public g_GuideStudentsInfo As GuideStudentsInfo = New GuideStudentsInfo
+
+    '定义手机号码与推荐号校验正则表达式
+    Private mobileReg As New Regex("^1[3-9][0-9]{9}$")
+    Private recNoReg As New Regex("^[A-Za-z0-9]{4}-7[0-9]{2}$")
+
+    Sub alertMsg(msg As String, title As String)
+        MsgBox(msg, MsgBoxStyle.OkOnly, title)
+    End Sub
+
+    ''' <summary>
+    ''' Removes Word's end marks (cell end CR BEL, paragraph end CR, page and section breaks) from
+    ''' read text; an empty cell gives "".
+    ''' </summary>
+    Function filterWordTableText(text As String) As String
+        If text Is Nothing Then
+            Return ""
+        End If
+        Return text.Replace(ChrW(7), "").Replace(ChrW(12), "").TrimEnd(ChrW(13))
+    End Function
+
+    ''' <summary>
+    ''' Enables or disables the TextBox and NumericUpDown controls inside ctrl, going into nested
+    ''' panels.
+    ''' </summary>
+    Sub SetCtrlEnabled(ByVal ctrl As Control, ByVal bool As Boolean)
+        For Each c As Control In ctrl.Controls
+            If TypeOf c Is TextBox Or TypeOf c Is NumericUpDown Then
+                c.Enabled = bool
+            End If
+            If TypeOf c Is Panel Then
+                SetCtrlEnabled(c, bool)
+            End If
+        Next
+    End Sub
+
+    Function GetByteLength(ByVal str As String) As Integer
+        Return Encoding.Default.GetBytes(str).Length
+    End Function
+
+    Function IsMobile(str As String) As Boolean
+        Return mobileReg.IsMatch(str)
+    End Function
+
+    ''' <summary>
+    ''' 教育部下发的推荐号，如 a001-701：前四位为字母和数字，五六位为"-7"，七八位为数字。
+    ''' </summary>
+    Function IsRecNo(str As String) As Boolean
+        Return recNoReg.IsMatch(str)
+    End Function
+
+    ''' <summary>
+    ''' Checks a 15- or 18-digit ID card number: digits, a real birth date and, for 18 digits, the
+    ''' check digit. Returns "" when it passes, otherwise the message to show.
+    ''' </summary>
+    Function IDCardValidate(idCard As String) As String
+        If Not Regex.IsMatch(idCard, "^([0-9]{15}|[0-9]{17}[0-9Xx])$") Then
+            Return "身份证号码位数或字符不正确"
+        End If
+        Dim birth As String
+        If idCard.Length = 15 Then
+            birth = "19" & idCard.Substring(6, 6)
+        Else
+            birth = idCard.Substring(6, 8)
+        End If
+        If Not IsDate(birth.Substring(0, 4) & "-" & birth.Substring(4, 2) & "-" & birth.Substring(6, 2)) Then
+            Return "身份证号码中的出生日期不正确"
+        End If
+        If idCard.Length = 18 Then
+            Dim weights() As Integer = {7, 9, 10, 5, 8, 4, 2, 1, 6, 3, 7, 9, 10, 5, 8, 4, 2}
+            Dim sum As Integer = 0
+            For i As Integer = 0 To 16
+                sum += CInt(idCard.Substring(i, 1)) * weights(i)
+            Next
+            If Not "10X98765432".Substring(sum Mod 11, 1).Equals(idCard.Substring(17, 1).ToUpper()) Then
+                Return "身份证号码校验位不正确"
+            End If
+        End If
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' 主题词输入：回车及除分号外的标点符号不能输入，其余按最大字节数限制。
+    ''' </summary>
+    Sub SignLimit(sender As Object, e As KeyPressEventArgs)
+        If e.KeyChar > ChrW(31) And (Char.IsPunctuation(e.KeyChar) Or Char.IsSymbol(e.KeyChar)) And e.KeyChar <> ";"c And e.KeyChar <> "；"c Then
+            e.Handled = True
+        Else
+            CheckInputMaxBytes(sender, e)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The unit (school) list: the same code tree as getNode.
+    ''' </summary>
+    Sub getUnitNode(sqlTag As String, tv As TreeView, Optional likeParm As String = Nothing, Optional hasSubNode As Boolean = False)
+        getNode(sqlTag, tv, likeParm, hasSubNode)
+    End Sub
+
+    ''' <summary>
+    ''' Closes the document, keeping what the windows wrote into it.
+    ''' </summary>
+    Sub CloseDoc(doc As Microsoft.Office.Interop.Word.Document)
+        doc.Close(Word.WdSaveOptions.wdSaveChanges)
+    End Sub
 End Module
