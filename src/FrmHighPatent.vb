@@ -1,0 +1,20 @@
+''' <summary>
+''' 高等学校专利奖推荐书（"5"）。
+''' </summary>
+Public Class FrmHighPatent
+    Inherits FrmRecommendation
+
+    Protected Overrides Sub AddSections()
+        Text = "高等学校专利奖推荐书"
+        AddSection("一、项目基本情况", New UcHighPatentBaseInfo())
+        AddWordSection("二、项目简介", "项目简介")
+        AddWordSection("三、主要技术发明", "主要技术发明")
+        Dim comments As TreeNode = tvContent.Nodes.Add("四、第三方评价和应用情况")
+        AddWordSection("第三方评价和应用情况", "第三方评价和应用情况", comments)
+        AddSection("经济效益", New UcCommonEffectiveness("经济效益"), comments)
+        AddSection("五、本项目成果曾获科技奖励情况", New UcCommonWinAward("本项目成果曾获科技奖励情况", "六、发明人情况表"))
+        AddSection("六、发明人情况表", New UcCommonCompleteHuman("六、发明人情况表", "七、专利权人情况表"))
+        AddSection("七、专利权人情况表", New UcCommonCompleteUnit("七、专利权人情况表", "八、推荐单位意见"))
+        AddWordSection("八、推荐单位意见", "推荐意见")
+    End Sub
+End Class
