@@ -3,7 +3,7 @@ Partial Public Class UcCommonBaseInfo
     Implements IUserControl
 
 #Region "txtSubject2 获得焦点时，显示标准代码的TreeView"
-    Private Sub txtSubject2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSubject2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubject2.GotFocus
         SetSelectedCtrl(txtSubject2, txtCode2, False, g_tvCode)
 
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
@@ -15,7 +15,7 @@ Partial Public Class UcCommonBaseInfo
 #End Region
 
 #Region "txtPublish 获得焦点时，显示标准代码的TreeView"
-    Private Sub txtPublish_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPublish_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPublish.GotFocus
         SetSelectedCtrl(txtPublish, lblPublishCode, False, g_tvCode)
 
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
@@ -25,7 +25,7 @@ Partial Public Class UcCommonBaseInfo
 #End Region
 
 #Region "txtSecrecyLevel 获得焦点时，显示标准代码的TreeView"
-    Private Sub txtSecrecyLevel_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecrecyLevel_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecrecyLevel.GotFocus
         SetSelectedCtrl(txtSecrecyLevel, lblSecrecyLevelCode, False, g_tvCode)
 
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
@@ -35,7 +35,7 @@ Partial Public Class UcCommonBaseInfo
 #End Region
 
 #Region "txtSecretDate 单击事件"
-    Private Sub txtSecretDate_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecretDate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecretDate.Click
         ' Passing Nothing for both controls means the free-text boxes have no code tree target.
         ' Only the hint text changes.
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
@@ -44,7 +44,7 @@ Partial Public Class UcCommonBaseInfo
 #End Region
 
 #Region "txtSecReviewMechanism 单击事件"
-    Private Sub txtSecReviewMechanism_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecReviewMechanism_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecReviewMechanism.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指有权审定批准项目密级的上级主管部门。－般不超过20个字。"
     End Sub
@@ -52,7 +52,7 @@ Partial Public Class UcCommonBaseInfo
 
 
 #Region "txtReviewGroup 获得焦点时，显示标准代码的TreeView"
-    Private Sub txtReviewGroup_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtReviewGroup_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtReviewGroup.GotFocus
         SetSelectedCtrl(txtReviewGroup, lblReviewGroup, False, g_tvCode)
         g_lblHint.Text = "参看推荐书填写说明。"
         Dim st As String = CType(Me.txtReviewGroup.Tag, String)
@@ -61,7 +61,7 @@ Partial Public Class UcCommonBaseInfo
 #End Region
 
 #Region "txtIndustry 获得焦点时，显示标准代码的TreeView"
-    Private Sub txtIndustry_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtIndustry_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIndustry.GotFocus
         SetSelectedCtrl(txtIndustry, lblIndustryCode, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边字母为代码，对应汉字为填写内容），鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim st As String = CType(Me.txtIndustry.Tag, String)
@@ -70,7 +70,7 @@ Partial Public Class UcCommonBaseInfo
 #End Region
 
 #Region "txtTechnicalField 单击事件"
-    Private Sub txtTechnicalField_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtTechnicalField_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTechnicalField.Click
         SetSelectedCtrl(Me.txtTechnicalField, Nothing, False, g_tvCode)
         g_lblHint.Text = "不超过50个字。"
     End Sub
@@ -82,7 +82,7 @@ Partial Public Class UcCommonBaseInfo
     ''' Restores the multiple-choice state of the task source tree. Each ";"-separated entry in
     ''' g_multipleChooseStr checks the node whose text equals it.
     ''' </summary>
-    Private Sub txtSource_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSource_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSource.Click
         txtSource.SelectionStart = 0
         g_lblHint.Text = "在本栏填写任务来源代码及名称,不同任务来源间请用""；""隔开。A1、国家科技攻关计划，A2、863计划，A3、973计划，A4、其他计划；B.部委计划；C.省、市、自治区计划；D1、国家自然科学基金，D2、其他基金；E.企业；F.国际合作；G.非职务； H.自选；I.其他； -般不超过200个字符。"
         ' Only the task source box passes True here, and it is also the only box whose tree is
@@ -140,35 +140,35 @@ Partial Public Class UcCommonBaseInfo
 #End Region
 
 #Region "txtPlanAndFundName 单击事件"
-    Private Sub txtPlanAndFundName_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPlanAndFundName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPlanAndFundName.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指任务来源中的各类研究开发项目列入计划、基金的名称和编号。要求不超过300 个汉字。"
     End Sub
 #End Region
 
 #Region "txtWarrant 单击事件"
-    Private Sub txtWarrant_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWarrant_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWarrant.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指直接支持该项目发明成立的已授权发明专利数。列入计数的专利应为本项目独有，且未在其他获奖项目或本年度其他推荐项目中使用过的。"
     End Sub
 #End Region
 
 #Region "txtApply 单击事件"
-    Private Sub txtApply_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtApply.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "申请"
     End Sub
 #End Region
 
 #Region "txtStartTime 单击事件"
-    Private Sub txtStartTime_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtStartTime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtStartTime.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
 #End Region
 
 #Region "txtPropertyRight 单击事件"
-    Private Sub txtPropertyRight_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPropertyRight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指直接支持该项目发明成立的除发明专利外其他授权的知识产权数，如授权的软件著作权、集成电路布图设计权、植物新品种权等等。列入计数的知识产权应为本项目独有，且未在其他获奖项目或本年度其他推荐项目中使用过的。"
         ' The component panel opens here and stays open until computeProjectRight runs with focus
@@ -178,7 +178,7 @@ Partial Public Class UcCommonBaseInfo
 #End Region
 
 #Region "txtComplete 单击事件"
-    Private Sub txtComplete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtComplete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtComplete.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
@@ -211,7 +211,7 @@ Partial Public Class UcCommonBaseInfo
 #End Region
 
 
-    Private Sub nudSecrecyTerm_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub nudSecrecyTerm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudSecrecyTerm.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指定密审查机构批准的保密年限（填写整数年限），最高保密年限100年"
     End Sub
@@ -221,7 +221,7 @@ Partial Public Class UcCommonBaseInfo
     ''' Patent counts take integer input only. The same check guards the six component boxes whose
     ''' values are summed into the total.
     ''' </summary>
-    Private Sub txtWarrant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtWarrant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWarrant.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
@@ -229,7 +229,7 @@ Partial Public Class UcCommonBaseInfo
     ''' The total box takes no typing. Backspace is the only key let through, and it wipes the total
     ''' and all six components together so the total never disagrees with its parts.
     ''' </summary>
-    Private Sub txtPropertyRight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtPropertyRight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPropertyRight.KeyPress
         If e.KeyChar = Chr(Keys.Back) Then
             txtPropertyRight.Text = ""
             txtInternationalStandard.Text = ""
@@ -245,14 +245,14 @@ Partial Public Class UcCommonBaseInfo
         End If
     End Sub
 
-    Private Sub txtApply_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtApply_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtApply.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
     ''' <summary>
     ''' Remaining length is MaxLength minus the current length. With MaxLength 300 and 120
     ''' characters typed, the label shows 180.
     ''' </summary>
-    Private Sub txtPlanAndFundName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtPlanAndFundName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPlanAndFundName.KeyUp
         Dim count As Integer = txtPlanAndFundName.MaxLength - txtPlanAndFundName.Text.Length
         Label22.Text = "计划、基金名称和编号：（限输入" + count.ToString + "字）"
     End Sub
@@ -261,7 +261,7 @@ Partial Public Class UcCommonBaseInfo
     ''' Repeats the KeyUp calculation so that changes made without a key release, such as pasting or
     ''' setting Text in code, still refresh the counter.
     ''' </summary>
-    Private Sub txtPlanAndFundName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPlanAndFundName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPlanAndFundName.TextChanged
         Dim count As Integer = txtPlanAndFundName.MaxLength - txtPlanAndFundName.Text.Length
         Label22.Text = "计划、基金名称和编号：（限输入" + count.ToString + "字）"
 
@@ -271,7 +271,7 @@ Partial Public Class UcCommonBaseInfo
     ''' Only Backspace is let through. It clears the second subject and its code together, so both
     ''' can only be refilled from the code tree.
     ''' </summary>
-    Private Sub txtSubject2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSubject2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSubject2.KeyPress
         If e.KeyChar = Chr(Keys.Back) Then
             txtSubject2.Text = ""
             txtCode2.Text = ""
@@ -285,43 +285,43 @@ Partial Public Class UcCommonBaseInfo
     ''' CheckInputMaxBytes screens typed keys. The TextChanged handler of the same box covers text
     ''' that arrives another way.
     ''' </summary>
-    Private Sub txtChineseName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtChineseName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtChineseName.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtEnglishName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtEnglishName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEnglishName.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtSubHeading_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSubHeading_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSubHeading.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtRecNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtRecNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRecNo.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtResultsNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtResultsNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtResultsNo.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtSecReviewMechanism_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSecReviewMechanism_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecReviewMechanism.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtTechnicalField_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtTechnicalField_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTechnicalField.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtInternationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtInternationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtInternationalStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtNationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtNationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNationalStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtOccupationStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtOccupationStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOccupationStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
 
     End Sub
@@ -343,19 +343,19 @@ Partial Public Class UcCommonBaseInfo
     ''' Leaving the total box also tries to rebuild it. While focus sits in a component box this
     ''' does nothing.
     ''' </summary>
-    Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
         computeProjectRight()
     End Sub
 
-    Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
         computeProjectRight()
     End Sub
 
-    Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
         computeProjectRight()
     End Sub
 
-    Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
         computeProjectRight()
     End Sub
 
@@ -422,24 +422,24 @@ Partial Public Class UcCommonBaseInfo
         End If
     End Sub
 
-    Private Sub txtRecTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtRecTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRecTime.KeyPress
         ' Enter is swallowed in the date boxes. Every other key passes unchanged.
         If e.KeyChar = Chr(13) Then
             e.Handled = True
         End If
     End Sub
-    Private Sub txtSecretDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSecretDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecretDate.KeyPress
         If e.KeyChar = Chr(13) Then
             e.Handled = True
         End If
     End Sub
-    Private Sub txtStartTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtStartTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStartTime.KeyPress
         If e.KeyChar = Chr(13) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtComplete_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtComplete_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtComplete.KeyPress
         If e.KeyChar = Chr(13) Then
             e.Handled = True
         End If
@@ -449,37 +449,37 @@ Partial Public Class UcCommonBaseInfo
     ''' Cuts the text with bSubstring against MaxLength after every change, including pasted text
     ''' that bypasses the KeyPress check.
     ''' </summary>
-    Private Sub txtChineseName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtChineseName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChineseName.TextChanged
         Dim tb As TextBox = CType(sender, TextBox)
         tb.Text = bSubstring(tb.Text, tb.MaxLength)
     End Sub
 
-    Private Sub txtEnglishName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEnglishName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnglishName.TextChanged
         Dim tb As TextBox = CType(sender, TextBox)
         tb.Text = bSubstring(tb.Text, tb.MaxLength)
     End Sub
 
-    Private Sub txtSubHeading_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSubHeading_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubHeading.TextChanged
         Dim tb As TextBox = CType(sender, TextBox)
         tb.Text = bSubstring(tb.Text, tb.MaxLength)
     End Sub
 
-    Private Sub txtRecNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRecNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecNo.TextChanged
         Dim tb As TextBox = CType(sender, TextBox)
         tb.Text = bSubstring(tb.Text, tb.MaxLength)
     End Sub
 
-    Private Sub txtResultsNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtResultsNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtResultsNo.TextChanged
         Dim tb As TextBox = CType(sender, TextBox)
         tb.Text = bSubstring(tb.Text, tb.MaxLength)
     End Sub
 
-    Private Sub txtTechnicalField_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtTechnicalField_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTechnicalField.TextChanged
         Dim tb As TextBox = CType(sender, TextBox)
         tb.Text = bSubstring(tb.Text, tb.MaxLength)
     End Sub
 
-    Private Sub txtSecReviewMechanism_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecReviewMechanism_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecReviewMechanism.TextChanged
         Dim tb As TextBox = CType(sender, TextBox)
         tb.Text = bSubstring(tb.Text, tb.MaxLength)
     End Sub

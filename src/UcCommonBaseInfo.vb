@@ -426,38 +426,38 @@ Partial Public Class UcCommonBaseInfo
 
     End Sub
 
-    Private Sub txtChineseName_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtChineseName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChineseName.Click
         ' Free-text fields pass Nothing for both controls, unlike the code-backed fields, which
         ' pass their own targets.
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "项目名称中一般不得用xx研究、企业名称等字样。项目名称字数（含符号）不超过30 个汉字，英文不超过200个字符。"
     End Sub
 
-    Private Sub txtEnglishName_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEnglishName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnglishName.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "项目名称中一般不得用xx研究、企业名称等字样。项目名称字数（含符号）不超过30 个汉字，英文不超过200个字符。"
     End Sub
 
-    Private Sub txtSubHeading_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSubHeading_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubHeading.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按《国家汉语主题词表》填写3个至7个与推荐项目技术内容密切相关的主题词，每个词语间应加""；""号。"
     End Sub
 
-    Private Sub txtRecNo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRecNo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecNo.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         ' The format described here is not checked; the recommendation number only has to be
         ' non-empty.
         g_lblHint.Text = "请填写推荐单位提供的8位推荐号（如0001-101）。其中前4位为学校代码，第6位为奖种代码(如果奖种为字母，字母必须大写)，后两位为顺序号。"
     End Sub
 
-    Private Sub txtResultsNo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtResultsNo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtResultsNo.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         ' The hint describes year, type, school code and serial number. Check tests only the
         ' pattern shape given further up.
         g_lblHint.Text = "请填写成果登记号（如360-14-20020019），其中前4位为""360-""，第5-6位为年份，第8位为项目类型""1为基础理论和软科学，2为应用技术""。第9-11位为学校代码，后4位为流水号。"
     End Sub
 
-    Private Sub txtRecUnit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRecUnit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecUnit.GotFocus
         ' Code-backed fields react on GotFocus and pass their text box together with the label
         ' that gets the code. The Tag of the text box is the key passed to getNode; an empty Tag
         ' gives Nothing.
@@ -467,12 +467,12 @@ Partial Public Class UcCommonBaseInfo
         getNode(key, g_tvCode, Nothing, True)
     End Sub
 
-    Private Sub txtRecTime_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRecTime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecTime.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
 
-    Private Sub txtSubject1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSubject1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubject1.GotFocus
         SetSelectedCtrl(Me.txtSubject1, Me.txtCode1, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
         Dim key As String = Me.txtSubject1.Tag

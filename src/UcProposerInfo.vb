@@ -692,7 +692,7 @@ Public Class UcProposerInfo
 
     End Sub
 
-    Private Sub txtWorkUnitCopy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtWorkUnitCopy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWorkUnitCopy.KeyPress
 
         If e.KeyChar = Chr(Keys.Escape) Then '27 corresponds to the esc key 
             workUnitBox.Hide()
