@@ -2,6 +2,327 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
     Inherits System.Windows.Forms.UserControl
     Implements IUserControl
 
+    ''' <summary>
+    ''' 初始化窗体
+    ''' </summary>
+    Public Sub New()
+
+        ' 此调用是 Windows 窗体设计器所必需的。
+        InitializeComponent()
+
+        ' 在 InitializeComponent() 调用之后添加任何初始化。
+        init() '初始化项目名称的显示
+        Dim nlength As Integer = Me.txtPlanAndFundName.MaxLength - Me.txtPlanAndFundName.Text.Length
+        Dim text As String = "计划、基金名称和编号：（限输入" & nlength.ToString & "字）"
+        Me.Label22.Text = text
+        Me.Dock = DockStyle.Fill
+    End Sub
+
+    ''' <summary>
+    ''' 初始化界面文本框
+    ''' </summary>
+    Private Sub init()
+        Try
+            g_ProjectBasicInfo.ChName = GetBookmarkContent("项目名称中文名")
+            g_ProjectBasicInfo.EnName = GetBookmarkContent("项目名称英文名")
+            g_ProjectBasicInfo.SubHeading = GetBookmarkContent("主题词")
+            g_ProjectBasicInfo.RecommendNo = GetBookmarkContent("推荐号")
+            g_ProjectBasicInfo.RecommendUnit = GetBookmarkContent("推荐单位")
+            g_ProjectBasicInfo.RecommendTime = GetBookmarkContent("推荐时间")
+            g_ProjectBasicInfo.Publish = GetBookmarkContent("项目名称可否公布")
+            g_ProjectBasicInfo.SecrecyLevel = GetBookmarkContent("项目密级")
+            g_ProjectBasicInfo.SecretDate = GetBookmarkContent("定密日期")
+            g_ProjectBasicInfo.SubjectName1 = GetBookmarkContent("学科分类名称1")
+            g_ProjectBasicInfo.SubjectCode1 = GetBookmarkContent("学科分类代码1")
+            g_ProjectBasicInfo.ReviewGroup = GetBookmarkContent("学科评审组名称")
+            g_ProjectBasicInfo.Industry = GetBookmarkContent("所属国民经济行业")
+            g_ProjectBasicInfo.Source = GetBookmarkContent("任务来源")
+            g_ProjectBasicInfo.SecrecyTerm = GetBookmarkContent("保密期限")
+            g_ProjectBasicInfo.SecReviewMechanism = GetBookmarkContent("定密审查机构")
+            g_ProjectBasicInfo.SubjectName2 = GetBookmarkContent("学科分类名称2")
+            g_ProjectBasicInfo.SubjectCode2 = GetBookmarkContent("学科分类代码2")
+            g_ProjectBasicInfo.TechnicalField = GetBookmarkContent("所属科学技术领域")
+            g_ProjectBasicInfo.PlanAndFundName = GetBookmarkContent("具体计划、基金的名称和编号")
+            g_ProjectBasicInfo.Warrant = GetBookmarkContent("授权")
+            g_ProjectBasicInfo.StartTime = GetBookmarkContent("起始")
+            g_ProjectBasicInfo.Complete = GetBookmarkContent("完成")
+            g_ProjectBasicInfo.PropertyRight = GetBookmarkContent("授权的其他知识产权")
+            g_ProjectBasicInfo.CountryReviewGroup = GetBookmarkContent("国家奖学科评审组")
+
+            lblRecUnitCode.Text = GetBookmarkContent("学校代码")
+            lblReviewGroup.Text = GetBookmarkContent("学科评审组代码")
+            lblPublishCode.Text = GetBookmarkContent("项目名称可否公布代码")
+            lblSourceCode.Text = GetBookmarkContent("任务来源代码")
+            lblIndustryCode.Text = GetBookmarkContent("所属国民经济行业代码")
+            lblSecrecyLevelCode.Text = GetBookmarkContent("项目密级代码")
+            lblCountryReviewGroup.Text = GetBookmarkContent("国家奖学科评审组代码")
+
+            '初始化保密期限
+            If Not IsEmpty(g_ProjectBasicInfo.SecrecyTerm) Then
+                nudSecrecyTerm.Value = CInt(g_ProjectBasicInfo.SecrecyTerm)
+            Else
+                nudSecrecyTerm.Value = 0
+            End If
+
+            txtChineseName.Text = g_ProjectBasicInfo.ChName
+            txtEnglishName.Text = g_ProjectBasicInfo.EnName
+            txtSubHeading.Text = g_ProjectBasicInfo.SubHeading
+            txtRecNo.Text = g_ProjectBasicInfo.RecommendNo
+            txtRecUnit.Text = g_ProjectBasicInfo.RecommendUnit
+            txtRecTime.Text = g_ProjectBasicInfo.RecommendTime
+            txtPublish.Text = g_ProjectBasicInfo.Publish
+            txtSecrecyLevel.Text = g_ProjectBasicInfo.SecrecyLevel
+            txtSecretDate.Text = g_ProjectBasicInfo.SecretDate
+            txtSubject1.Text = g_ProjectBasicInfo.SubjectName1
+            txtCode1.Text = g_ProjectBasicInfo.SubjectCode1
+            txtSubject2.Text = g_ProjectBasicInfo.SubjectName2
+            txtCode2.Text = g_ProjectBasicInfo.SubjectCode2
+            txtReviewGroup.Text = g_ProjectBasicInfo.ReviewGroup
+            txtCountryReviewGroup.Text = g_ProjectBasicInfo.CountryReviewGroup
+            txtIndustry.Text = g_ProjectBasicInfo.Industry
+            txtSource.Text = g_ProjectBasicInfo.Source
+            txtSecReviewMechanism.Text = g_ProjectBasicInfo.SecReviewMechanism
+            txtTechnicalField.Text = g_ProjectBasicInfo.TechnicalField
+            txtPlanAndFundName.Text = g_ProjectBasicInfo.PlanAndFundName
+            txtWarrant.Text = g_ProjectBasicInfo.Warrant
+            txtStartTime.Text = g_ProjectBasicInfo.StartTime
+            txtComplete.Text = g_ProjectBasicInfo.Complete
+            txtPropertyRight.Text = g_ProjectBasicInfo.PropertyRight
+            g_multipleChooseStr = g_ProjectBasicInfo.Source
+
+            '所获标准 国际标准/国家标准/行业标准/地方标准/企业标准/其他标准
+            txtInternationalStandard.Text = GetBookmarkContent("国际标准")
+            txtNationalStandard.Text = GetBookmarkContent("国家标准")
+            txtOccupationStandard.Text = GetBookmarkContent("行业标准")
+            txtLocalStandard.Text = GetBookmarkContent("地方标准")
+            txtEnterpriseStandard.Text = GetBookmarkContent("企业标准")
+            txtOtherPropertyRights.Text = GetBookmarkContent("其他知识产权")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 判断控件里的值是否输入正确
+    ''' </summary>
+    Private Function Check() As Boolean
+        If IsEmpty(Trim(txtChineseName.Text)) Then
+            MsgBox("项目名称（中文名） 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtChineseName.Focus()
+            Return False
+        End If
+
+        If IsEmpty(Trim(txtEnglishName.Text)) Then
+            MsgBox("项目名称（英文名） 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtEnglishName.Focus()
+            Return False
+        End If
+
+        If IsEmpty(Trim(txtSubHeading.Text)) Then
+            MsgBox("主题词 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtSubHeading.Focus()
+            Return False
+        End If
+
+        If IsEmpty(Trim(txtRecNo.Text)) Then
+            MsgBox("推荐号 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtRecNo.Focus()
+            Return False
+        End If
+
+        If IsEmpty(txtRecUnit.Text) Then
+            MsgBox("推荐单位 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtRecUnit.Focus()
+            Return False
+        End If
+
+        If Not IsEmpty(txtRecTime.Text) Then
+            If Not IsDate(txtRecTime.Text) Then
+                MsgBox("推荐时间 格式不正确 如：2014-01-01", MsgBoxStyle.OkOnly, "提示")
+                txtRecTime.Focus()
+                Return False
+            End If
+        End If
+
+        If IsEmpty(txtPublish.Text) Then
+            MsgBox("项目名称可否公布 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtPublish.Focus()
+            Return False
+        End If
+        If IsEmpty(txtSecrecyLevel.Text) Then
+            MsgBox("项目密级 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtSecrecyLevel.Focus()
+            Return False
+        End If
+
+        If Not lblSecrecyLevelCode.Text.Equals("9") Then
+            If nudSecrecyTerm.Value = 0 Then
+                MsgBox("保密期限 不能为0年", MsgBoxStyle.OkOnly, "提示")
+                nudSecrecyTerm.Focus()
+                Return False
+            End If
+        End If
+
+        If Not IsEmpty(txtSecretDate.Text) Then
+            If Not IsDate(txtSecretDate.Text) Then
+                MsgBox("定密日期 格式不正确 如：2014-01-01", MsgBoxStyle.OkOnly, "提示")
+                txtSecretDate.Focus()
+                Return False
+            End If
+        End If
+
+        If IsEmpty(txtSubject1.Text) Then
+            MsgBox("学科1 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtSubject1.Focus()
+            Return False
+        End If
+
+        If IsEmpty(txtReviewGroup.Text) Then
+            MsgBox("学科评审组 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtReviewGroup.Focus()
+            Return False
+        End If
+
+        If IsEmpty(txtCountryReviewGroup.Text) Then
+            MsgBox("国家奖学科评审组 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtCountryReviewGroup.Focus()
+            Return False
+        End If
+
+        If IsEmpty(txtIndustry.Text) Then
+            MsgBox("所属国民经济行业 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtIndustry.Focus()
+            Return False
+        End If
+
+        If IsEmpty(txtSource.Text) Then
+            MsgBox("任务来源 不能为空", MsgBoxStyle.OkOnly, "提示")
+            txtSource.Focus()
+            Return False
+        End If
+
+        If Not IsEmpty(txtStartTime.Text) Then
+            If Not IsDate(txtStartTime.Text) Then
+                MsgBox("起始时间 格式不正确 如：2014-01-01", MsgBoxStyle.OkOnly, "提示")
+                txtStartTime.Focus()
+                Return False
+            End If
+        End If
+
+        If Not IsEmpty(txtComplete.Text) Then
+            If Not IsDate(txtComplete.Text) Then
+                MsgBox("完成时间 格式不正确 如：2014-01-01", MsgBoxStyle.OkOnly, "提示")
+                txtComplete.Focus()
+                Return False
+            End If
+        End If
+
+        If Not IsEmpty(txtStartTime.Text) And Not IsEmpty(txtComplete.Text) Then
+            If Date.Parse(txtStartTime.Text) > Date.Parse(txtComplete.Text) Then
+                MsgBox("起始时间大于完成时间，请重新填写", MsgBoxStyle.OkOnly, "提示")
+                txtStartTime.Focus()
+                Return False
+            End If
+        End If
+
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' 将项目基本信息输入到word里
+    ''' </summary>
+    Private Sub InsertToWord()
+        '中英文名称
+        InputDocByBookmark("项目名称中文名", Trim(txtChineseName.Text))
+        InputDocByBookmark("项目名称", Trim(txtChineseName.Text))
+        InputDocByBookmark("项目名称英文名", Trim(txtEnglishName.Text))
+        '主题词
+        InputDocByBookmark("主题词", Trim(txtSubHeading.Text))
+        '推荐/登记
+        InputDocByBookmark("推荐号", Trim(txtRecNo.Text))
+        InputDocByBookmark("推荐单位", txtRecUnit.Text)
+        InputDocByBookmark("推荐时间", txtRecTime.Text)
+        '项目样式
+        InputDocByBookmark("项目名称可否公布", txtPublish.Text)
+        InputDocByBookmark("项目密级", txtSecrecyLevel.Text)
+
+        '学科分类/代码
+        InputDocByBookmark("学科分类名称1", txtSubject1.Text)
+        InputDocByBookmark("学科名称", txtSubject1.Text)
+        InputDocByBookmark("学科分类代码1", txtCode1.Text)
+        InputDocByBookmark("学科代码", txtCode1.Text)
+        '学科评审组/代码
+        InputDocByBookmark("学科评审组", txtReviewGroup.Text)
+        InputDocByBookmark("学科评审组代码", lblReviewGroup.Text)
+        InputDocByBookmark("学科评审组名称", txtReviewGroup.Text)
+        InputDocByBookmark("国家奖学科评审组", txtCountryReviewGroup.Text)
+        '所属国民经济行业
+        InputDocByBookmark("所属国民经济行业", txtIndustry.Text)
+        '任务来源
+        InputDocByBookmark("任务来源", txtSource.Text)
+
+        '代码
+        InputDocByBookmark("学校代码", lblRecUnitCode.Text)
+        InputDocByBookmark("项目名称可否公布代码", lblPublishCode.Text)
+        InputDocByBookmark("项目密级代码", lblSecrecyLevelCode.Text)
+        InputDocByBookmark("所属国民经济行业代码", lblIndustryCode.Text)
+        InputDocByBookmark("任务来源代码", lblSourceCode.Text)
+        InputDocByBookmark("国家奖学科评审组代码", lblCountryReviewGroup.Text)
+
+        '学科分类名称2代码
+        InputDocByBookmark("学科分类名称2", txtSubject2.Text)
+        InputDocByBookmark("学科分类代码2", txtCode2.Text)
+
+        InputDocByBookmark("所属科学技术领域", txtTechnicalField.Text)
+        InputDocByBookmark("具体计划、基金的名称和编号", txtPlanAndFundName.Text)
+        InputDocByBookmark("授权", txtWarrant.Text)
+        InputDocByBookmark("起始", txtStartTime.Text)
+        InputDocByBookmark("完成", txtComplete.Text)
+        InputDocByBookmark("授权的其他知识产权", txtPropertyRight.Text)
+
+        If Not lblSecrecyLevelCode.Text.Equals("9") Then
+            InputDocByBookmark("定密日期", txtSecretDate.Text)
+            InputDocByBookmark("保密期限", nudSecrecyTerm.Value)
+            InputDocByBookmark("定密审查机构", txtSecReviewMechanism.Text)
+        Else
+            InputDocByBookmark("定密日期", "")
+            InputDocByBookmark("保密期限", "")
+            InputDocByBookmark("定密审查机构", "")
+        End If
+
+        '所获标准 国际标准/国家标准/行业标准/地方标准/企业标准/其他标准
+        InputDocByBookmark("国际标准", txtInternationalStandard.Text)
+        InputDocByBookmark("国家标准", txtNationalStandard.Text)
+        InputDocByBookmark("行业标准", txtOccupationStandard.Text)
+        InputDocByBookmark("地方标准", txtLocalStandard.Text)
+        InputDocByBookmark("企业标准", txtEnterpriseStandard.Text)
+        InputDocByBookmark("其他知识产权", txtOtherPropertyRights.Text)
+    End Sub
+
+    ''' <summary>
+    ''' 保存项目基本信息
+    ''' </summary>
+    Public Function Save() As Boolean Implements IUserControl.Save
+        If Check() Then
+            InsertToWord()
+            Cancel()
+            Save = True
+        Else
+            Save = False
+        End If
+    End Function
+
+    Public Sub Edit() Implements IUserControl.Edit
+        SetCtrlEnabled(TableLayoutPanel1, True)
+        _UCStateTables(_CurrentUCIndex) = _UCStateTables(_CurrentUCIndex).EditClick()
+    End Sub
+
+    '取消
+    Public Sub Cancel() Implements IUserControl.Cancel
+        SetCtrlEnabled(TableLayoutPanel1, False)
+        init()
+    End Sub
+
 #Region " Methods "
     'on_click
     Private Sub txtSource_Click(ByVal sender As Object, ByVal e As System.EventArgs)
