@@ -348,7 +348,7 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         init()
     End Sub
 
-    Private Sub txtSecrecyLevel_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecrecyLevel_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecrecyLevel.GotFocus
         SetSelectedCtrl(txtSecrecyLevel, lblSecrecyLevelCode, False, PeltaFen.g_tvCode)
 
         Dim strValue As String
@@ -358,17 +358,17 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         getNode(strValue, PeltaFen.g_tvCode, Nothing, False)
     End Sub
 
-    Private Sub txtSecretDate_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecretDate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecretDate.Click
         SetSelectedCtrl(Nothing, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
 
-    Private Sub txtSecReviewMechanism_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecReviewMechanism_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecReviewMechanism.Click
         SetSelectedCtrl(Nothing, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "指有权审定批准项目密级的上级主管部门。－般不超过20个字。"
     End Sub
 
-    Private Sub txtReviewGroup_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtReviewGroup_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtReviewGroup.GotFocus
         SetSelectedCtrl(txtReviewGroup, lblReviewGroup, False, PeltaFen.g_tvCode)
         Dim strValue As String
         g_lblHint.Text = "参看推荐书填写说明。"
@@ -376,7 +376,7 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         getNode(strValue, PeltaFen.g_tvCode, Nothing, False)
     End Sub
 
-    Private Sub txtIndustry_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtIndustry_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIndustry.GotFocus
         SetSelectedCtrl(txtIndustry, lblIndustryCode, False, PeltaFen.g_tvCode)
         Dim strValue As String
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边字母为代码，对应汉字为填写内容），鼠标单击输入，系统将自动在栏目中填入相应内容。"
@@ -384,12 +384,12 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         getNode(strValue, PeltaFen.g_tvCode, Nothing, False)
     End Sub
 
-    Private Sub txtTechnicalField_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtTechnicalField_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTechnicalField.Click
         SetSelectedCtrl(txtTechnicalField, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "不超过50个字。"
     End Sub
 
-    Private Sub txtSource_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSource_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSource.Click
         Dim strArray() As String
         Dim enumer1 As IEnumerator
         Dim enumer2 As IEnumerator
@@ -446,34 +446,34 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         End If
     End Sub
 
-    Private Sub txtPlanAndFundName_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPlanAndFundName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPlanAndFundName.Click
         SetSelectedCtrl(Nothing, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "指任务来源中的各类研究开发项目列入计划、基金的名称和编号。要求不超过300 个汉字。"
     End Sub
 
-    Private Sub txtWarrant_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWarrant_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWarrant.Click
         SetSelectedCtrl(Nothing, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "指直接支持该项目发明成立的已授权发明专利数。列入计数的专利应为本项目独有，且未在其他获奖项目或本年度其他推荐项目中使用过的。"
     End Sub
 
-    Private Sub txtApply_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtApply.Click
         SetSelectedCtrl(Nothing, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "申请"
     End Sub
 
-    Private Sub txtStartTime_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtStartTime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtStartTime.Click
         SetSelectedCtrl(Nothing, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
 
-    Private Sub txtPropertyRight_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPropertyRight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.Click
         SetSelectedCtrl(Nothing, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "指直接支持该项目发明成立的除发明专利外其他授权的知识产权数，如授权的软件著作权、集成电路布图设计权、植物新品种权等等。列入计数的知识产权应为本项目独有，且未在其他获奖项目或本年度其他推荐项目中使用过的。"
         ' Opens the breakdown panel so the total can be built from its parts.
         pnlStandard.Show()
     End Sub
 
-    Private Sub txtComplete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtComplete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtComplete.Click
         SetSelectedCtrl(Nothing, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
@@ -503,12 +503,12 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
     End Function
 
 
-    Private Sub nudSecrecyTerm_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub nudSecrecyTerm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudSecrecyTerm.Click
         SetSelectedCtrl(Nothing, Nothing, False, PeltaFen.g_tvCode)
         g_lblHint.Text = "指定密审查机构批准的保密年限（填写整数年限），最高保密年限100年"
     End Sub
 
-    Private Sub txtAwardCls_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtAwardCls_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAwardCls.GotFocus
         SetSelectedCtrl(txtAwardCls, lblAwardClsCode, False, PeltaFen.g_tvCode)
         Dim strValue As String
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。查看填写说明。"
@@ -520,12 +520,12 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
     ''' <summary>
     ''' Counting fields accept only whole numbers, which computeProjectRight depends on.
     ''' </summary>
-    Private Sub txtWarrant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtWarrant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWarrant.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
 
-    Private Sub txtPropertyRight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtPropertyRight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPropertyRight.KeyPress
         ' The total can't be typed into and only changes through computeProjectRight. Backspace
         ' clears it together with all six parts so the total and its breakdown never disagree.
         If e.KeyChar = ChrW(Keys.Back) Then
@@ -542,11 +542,11 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         End If
     End Sub
 
-    Private Sub txtApply_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtApply_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtApply.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtSubject2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSubject2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSubject2.KeyPress
         ' Subject and code are cleared as a pair. Other typing is blocked, so the value can only
         ' come from the code list.
         If e.KeyChar = ChrW(Keys.Back) Then
@@ -560,32 +560,32 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
 
 #Region "输入个数控制"
 
-    Private Sub txtChineseName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtChineseName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtChineseName.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtEnglishName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtEnglishName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEnglishName.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtSubHeading_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSubHeading_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSubHeading.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtRecNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtRecNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRecNo.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtResultsNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtResultsNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtResultsNo.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtSecReviewMechanism_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSecReviewMechanism_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecReviewMechanism.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
 
-    Private Sub txtTechnicalField_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtTechnicalField_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTechnicalField.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
@@ -597,27 +597,27 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
     ''' The six breakdown counts use the same integer filter as the other counting fields, so their
     ''' sum can be parsed.
     ''' </summary>
-    Private Sub txtInternationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtInternationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtInternationalStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtNationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtNationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNationalStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtOccupationStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtOccupationStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOccupationStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtLocalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtLocalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLocalStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtEnterpriseStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtEnterpriseStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterpriseStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtOtherPropertyRights_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtOtherPropertyRights_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOtherPropertyRights.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
@@ -626,31 +626,31 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
     ''' Each of the seven fields recomputes on leaving. The focus test inside decides whether the
     ''' total is written.
     ''' </summary>
-    Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
         computeProjectRight()
     End Sub
 
-    Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
         computeProjectRight()
     End Sub
 
-    Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
         computeProjectRight()
     End Sub
 
-    Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
         computeProjectRight()
     End Sub
 
-    Private Sub txtLocalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtLocalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLocalStandard.LostFocus
         computeProjectRight()
     End Sub
 
-    Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnterpriseStandard.LostFocus
         computeProjectRight()
     End Sub
 
-    Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOtherPropertyRights.LostFocus
         computeProjectRight()
     End Sub
 
@@ -699,7 +699,7 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
 
 #End Region
 
-    Private Sub txtRecTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtRecTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRecTime.KeyPress
         ' Enter is discarded in the date fields so it is never taken as input.
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
@@ -707,19 +707,19 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
     End Sub
 
 
-    Private Sub txtSecretDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSecretDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecretDate.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtStartTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtStartTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStartTime.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtComplete_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtComplete_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtComplete.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
         End If
@@ -727,7 +727,7 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
 
 #Region " 字符类型编辑 ，限定文本字符个数 "
 
-    Private Sub txtChineseName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtChineseName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChineseName.TextChanged
         Dim txtBox As TextBox
         txtBox = CType(sender, TextBox)
         ' Each length-limited field is cut back through bSubstring against its MaxLength on every
@@ -736,45 +736,45 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
     End Sub
 
 
-    Private Sub txtEnglishName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEnglishName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnglishName.TextChanged
         Dim txtBox As TextBox
         txtBox = CType(sender, TextBox)
         txtBox.Text = bSubstring(txtBox.Text, txtBox.MaxLength)
     End Sub
 
-    Private Sub txtSubHeading_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSubHeading_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubHeading.TextChanged
         Dim txtBox As TextBox
         txtBox = CType(sender, TextBox)
         txtBox.Text = bSubstring(txtBox.Text, txtBox.MaxLength)
     End Sub
 
-    Private Sub txtRecNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRecNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecNo.TextChanged
         Dim txtBox As TextBox
         txtBox = CType(sender, TextBox)
         txtBox.Text = bSubstring(txtBox.Text, txtBox.MaxLength)
     End Sub
 
-    Private Sub txtResultsNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim txtBox As TextBox
-        txtBox = CType(sender, TextBox)
-        txtBox.Text = bSubstring(txtBox.Text, txtBox.MaxLength)
-    End Sub
-
-
-    Private Sub txtTechnicalField_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtResultsNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtResultsNo.TextChanged
         Dim txtBox As TextBox
         txtBox = CType(sender, TextBox)
         txtBox.Text = bSubstring(txtBox.Text, txtBox.MaxLength)
     End Sub
 
 
-    Private Sub txtSecReviewMechanism_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtTechnicalField_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTechnicalField.TextChanged
         Dim txtBox As TextBox
         txtBox = CType(sender, TextBox)
         txtBox.Text = bSubstring(txtBox.Text, txtBox.MaxLength)
     End Sub
 
-    Private Sub txtPlanAndFundName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+
+    Private Sub txtSecReviewMechanism_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecReviewMechanism.TextChanged
+        Dim txtBox As TextBox
+        txtBox = CType(sender, TextBox)
+        txtBox.Text = bSubstring(txtBox.Text, txtBox.MaxLength)
+    End Sub
+
+    Private Sub txtPlanAndFundName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPlanAndFundName.KeyUp
         Dim iLength As Integer
         Dim strLabel2 As String
         ' Remaining count is characters, not bytes. Example: MaxLength 300 with 12 characters
@@ -784,7 +784,7 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         Label22.Text = strLabel2
     End Sub
 
-    Private Sub txtPlanAndFundName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPlanAndFundName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPlanAndFundName.TextChanged
         Dim iLength As Integer
         Dim strLabel2 As String
         ' Repeats the KeyUp update so the label also follows changes made without a key, such as

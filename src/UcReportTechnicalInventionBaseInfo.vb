@@ -325,7 +325,7 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
 
 #Region " Methods "
     'on_click
-    Private Sub txtSource_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSource_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSource.Click
         ' The caret is moved to the start before the hint and tree are set up.
         txtSource.SelectionStart = 0
         g_lblHint.Text = "在本栏填写任务来源代码及名称,不同任务来源间请用""；""隔开。A1、国家科技攻关计划，A2、863计划，A3、973计划，A4、其他计划；B.部委计划；C.省、市、自治区计划；D1、国家自然科学基金，D2、其他基金；E.企业；F.国际合作；G.非职务； H.自选；I.其他； -般不超过200个字符。"
@@ -381,11 +381,11 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
             Next
         End If
     End Sub
-    Private Sub txtPlanAndFundName_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPlanAndFundName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPlanAndFundName.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指任务来源中的各类研究开发项目列入计划、基金的名称和编号。要求不超过300 个汉字。"
     End Sub
-    Private Sub txtWarrant_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWarrant_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWarrant.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指直接支持该项目发明成立的已授权发明专利数。列入计数的专利应为本项目独有，且未在其他获奖项目或本年度其他推荐项目中使用过的。"
     End Sub
@@ -393,18 +393,18 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "申请"
     End Sub
-    Private Sub txtStartTime_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtStartTime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtStartTime.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
-    Private Sub txtPropertyRight_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPropertyRight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指直接支持该项目发明成立的除发明专利外其他授权的知识产权数，如授权的软件著作权、集成电路布图设计权、植物新品种权等等。列入计数的知识产权应为本项目独有，且未在其他获奖项目或本年度其他推荐项目中使用过的。"
         ' Clicking the total opens the category panel. computeProjectRight hides it again after
         ' the total is recomputed.
         pnlStandard.Show()
     End Sub
-    Private Sub txtComplete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtComplete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtComplete.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
@@ -429,15 +429,15 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
     Public Function GetRowsCount() As Integer Implements IUserControl.GetRowsCount
         Return 0
     End Function
-    Private Sub nudSecrecyTerm_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub nudSecrecyTerm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudSecrecyTerm.Click
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指定密审查机构批准的保密年限（填写整数年限），最高保密年限100年"
     End Sub
 
-    Private Sub txtWarrant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtWarrant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWarrant.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
-    Private Sub txtPropertyRight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtPropertyRight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPropertyRight.KeyPress
         ' Backspace in the total clears the total and all six categories together, so the total
         ' never disagrees with its parts. Any other key is swallowed, so the total cannot be typed
         ' in directly.
@@ -458,7 +458,7 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
     End Sub
 #End Region
 
-    Private Sub txtPlanAndFundName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtPlanAndFundName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPlanAndFundName.KeyUp
         ' Remaining count equals MaxLength minus the characters typed. For example, MaxLength 300
         ' with 120 typed shows 180. It counts characters, not bytes.
         Dim inputCharacterNum As Integer = txtPlanAndFundName.MaxLength - txtPlanAndFundName.Text.Length
@@ -466,7 +466,7 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
         Label22.Text = s
     End Sub
 
-    Private Sub txtPlanAndFundName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtPlanAndFundName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPlanAndFundName.TextChanged
         ' This repeats the KeyUp update so the label also follows pasted or programmatically set
         ' text.
         Dim inputCharacterNum As Integer = txtPlanAndFundName.MaxLength - txtPlanAndFundName.Text.Length
@@ -479,7 +479,7 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
     ''' Subject and code are changed only as a pair. Backspace clears both and is passed on, and any
     ''' other key is swallowed.
     ''' </summary>
-    Private Sub txtSubject2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSubject2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSubject2.KeyPress
         If e.KeyChar = Chr(Keys.Back) Then
             txtSubject2.Text = ""
             txtCode2.Text = ""
@@ -489,22 +489,22 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
         End If
     End Sub
     ''零星限制输入字节长度的输入控件，其他的请Handle相应的事件
-    Private Sub txtChineseName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtChineseName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtChineseName.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
-    Private Sub txtEnglishName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtEnglishName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEnglishName.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
-    Private Sub txtSubHeading_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSubHeading_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSubHeading.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
-    Private Sub txtRecNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtRecNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRecNo.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
-    Private Sub txtSecReviewMechanism_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSecReviewMechanism_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecReviewMechanism.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
-    Private Sub txtTechnicalField_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtTechnicalField_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTechnicalField.KeyPress
         CheckInputMaxBytes(sender, e)
     End Sub
 
@@ -515,44 +515,44 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub txtInternationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtInternationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtInternationalStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
-    Private Sub txtNationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtNationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNationalStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
-    Private Sub txtOccupationStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtOccupationStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOccupationStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
-    Private Sub txtLocalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtLocalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLocalStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
-    Private Sub txtEnterpriseStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtEnterpriseStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterpriseStandard.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
-    Private Sub txtOtherPropertyRights_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtOtherPropertyRights_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOtherPropertyRights.KeyPress
         CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtPropertyRight_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtPropertyRight_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
         computeProjectRight()
     End Sub
-    Private Sub txtOccupationStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtOccupationStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
         computeProjectRight()
     End Sub
-    Private Sub txtNationalStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtNationalStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
         computeProjectRight()
     End Sub
-    Private Sub txtInternationalStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtInternationalStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
         computeProjectRight()
     End Sub
-    Private Sub txtLocalStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtLocalStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLocalStandard.LostFocus
         computeProjectRight()
     End Sub
-    Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEnterpriseStandard.LostFocus
         computeProjectRight()
     End Sub
-    Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtOtherPropertyRights.LostFocus
         computeProjectRight()
     End Sub
 
@@ -589,26 +589,26 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
         End If
     End Sub
 
-    Private Sub txtRecTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtRecTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRecTime.KeyPress
         ' Enter is marked handled, so it never reaches the date box as input.
         If e.KeyChar = Chr(13) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtSecretDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSecretDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecretDate.KeyPress
         If e.KeyChar = Chr(13) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtStartTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtStartTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStartTime.KeyPress
         If e.KeyChar = Chr(13) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtComplete_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtComplete_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtComplete.KeyPress
         If e.KeyChar = Chr(13) Then
             e.Handled = True
         End If
@@ -617,31 +617,31 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
     ''零星限制输入字节长度的输入控件，其他的请Handle相应的事件
     ''有些textbox所设置的MaxLength大于实际允许的字符长度，那需要在textchanged事件中做即时处理，使输入到数据库中的变长字符不会大于实际允许的长度
 
-    Private Sub txtChineseName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtChineseName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtChineseName.TextChanged
         Dim t As TextBox = CType(sender, TextBox)
         ' Reassigning Text here re-enters this handler, so the trimmed text must already be within
         ' the limit for the second pass to leave it unchanged.
         t.Text = bSubstring(t.Text, t.MaxLength)
 
     End Sub
-    Private Sub txtEnglishName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtEnglishName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEnglishName.TextChanged
         Dim t As TextBox = CType(sender, TextBox)
         t.Text = bSubstring(t.Text, t.MaxLength)
 
     End Sub
-    Private Sub txtSubHeading_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtSubHeading_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSubHeading.TextChanged
         Dim t As TextBox = CType(sender, TextBox)
         t.Text = bSubstring(t.Text, t.MaxLength)
     End Sub
-    Private Sub txtRecNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtRecNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRecNo.TextChanged
         Dim t As TextBox = CType(sender, TextBox)
         t.Text = bSubstring(t.Text, t.MaxLength)
     End Sub
-    Private Sub txtTechnicalField_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtTechnicalField_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTechnicalField.TextChanged
         Dim t As TextBox = CType(sender, TextBox)
         t.Text = bSubstring(t.Text, t.MaxLength)
     End Sub
-    Private Sub txtSecReviewMechanism_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtSecReviewMechanism_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSecReviewMechanism.TextChanged
         Dim t As TextBox = CType(sender, TextBox)
         t.Text = bSubstring(t.Text, t.MaxLength)
     End Sub

@@ -339,25 +339,25 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
     ''' Code fields set the selected control and its code label, then open the code list using the
     ''' node key held in the box's Tag.
     ''' </summary>
-    Private Sub txtSecrecyLevel_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecrecyLevel_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecrecyLevel.GotFocus
         Call UtilsModule.SetSelectedCtrl(txtSecrecyLevel, lblSecrecyLevelCode, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim strTag As String = txtSecrecyLevel.Tag
         Call UtilsModule.getNode(strTag, g_tvCode, Nothing, False)
     End Sub
 
-    Private Sub txtSecretDate_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecretDate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecretDate.Click
         ' Plain fields pass Nothing for control and label, then show only a filling hint.
         Call UtilsModule.SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
 
-    Private Sub txtSecReviewMechanism_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecReviewMechanism_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecReviewMechanism.Click
         Call UtilsModule.SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指有权审定批准项目密级的上级主管部门。－般不超过20个字。"
     End Sub
 
-    Private Sub txtReviewGroup_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtReviewGroup_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtReviewGroup.GotFocus
         Call UtilsModule.SetSelectedCtrl(txtReviewGroup, lblReviewGroup, False, g_tvCode)
         g_lblHint.Text = "参看推荐书填写说明。"
         Dim strTag As String = txtReviewGroup.Tag
@@ -367,26 +367,26 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
     ''' <summary>
     ''' Unlike the other code fields, this handler leaves the hint text unchanged.
     ''' </summary>
-    Private Sub txtCountryReviewGroup_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtCountryReviewGroup_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCountryReviewGroup.GotFocus
         Call UtilsModule.SetSelectedCtrl(txtCountryReviewGroup, lblCountryReviewGroup, False, g_tvCode)
         Dim strTag As String = txtCountryReviewGroup.Tag
         Call UtilsModule.getNode(strTag, g_tvCode, Nothing, False)
     End Sub
 
-    Private Sub txtIndustry_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtIndustry_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIndustry.GotFocus
         Call UtilsModule.SetSelectedCtrl(txtIndustry, lblIndustryCode, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边字母为代码，对应汉字为填写内容），鼠标单击输入，系统将自动在栏目中填入相应内容。"
         Dim strTag As String = txtIndustry.Tag
         Call UtilsModule.getNode(strTag, g_tvCode, Nothing, False)
     End Sub
 
-    Private Sub txtTechnicalField_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtTechnicalField_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTechnicalField.Click
         ' Passes the box but no code label, and does not call getNode.
         Call UtilsModule.SetSelectedCtrl(txtTechnicalField, Nothing, False, g_tvCode)
         g_lblHint.Text = "不超过50个字。"
     End Sub
 
-    Private Sub txtSource_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSource_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSource.Click
         txtSource.SelectionStart = 0
         g_lblHint.Text = "在本栏填写任务来源代码及名称,不同任务来源间请用""；""隔开。A1、国家科技攻关计划，" &
                          "A2、863计划，A3、973计划，A4、其他计划；B.部委计划；C.省、市、自治区计划；D1、国家自然科学基金，D2、其他基金；E.企业；F.国际合作；" &
@@ -439,12 +439,12 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
 
     End Sub
 
-    Private Sub txtPlanAndFundName_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPlanAndFundName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPlanAndFundName.Click
         Call UtilsModule.SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指任务来源中的各类研究开发项目列入计划、基金的名称和编号。要求不超过300 个汉字。"
     End Sub
 
-    Private Sub txtWarrant_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWarrant_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWarrant.Click
         Call UtilsModule.SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指直接支持该项目发明成立的已授权发明专利数。列入计数的专利应为本项目独有，且未在其他获奖项目或本年度其他推荐项目中使用过的。"
     End Sub
@@ -454,12 +454,12 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
         g_lblHint.Text = "申请"
     End Sub
 
-    Private Sub txtStartTime_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtStartTime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtStartTime.Click
         Call UtilsModule.SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
 
-    Private Sub txtPropertyRight_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPropertyRight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.Click
         Call UtilsModule.SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指直接支持该项目发明成立的除发明专利外其他授权的知识产权数，如授权的软件著作权、集成电路布图设计权、植物新品种权等等。列入计数的知识产权应为本项目独有，且未在其他获奖项目或本年度其他推荐项目中使用过的。"
         ' Opens the breakdown panel. computeProjectRight hides it again once focus has left all
@@ -467,7 +467,7 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
         pnlStandard.Show()
     End Sub
 
-    Private Sub txtComplete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtComplete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtComplete.Click
         Call UtilsModule.SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
@@ -500,12 +500,12 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
         Return 0
     End Function
 
-    Private Sub nudSecrecyTerm_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub nudSecrecyTerm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudSecrecyTerm.Click
         Call UtilsModule.SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "指定密审查机构批准的保密年限（填写整数年限），最高保密年限100年"
     End Sub
 
-    Private Sub txtWarrant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtWarrant_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWarrant.KeyPress
         ' The breakdown boxes and this one share the same integer check with argument 10.
         Call UtilsModule.CheckInputIsInteger(sender, e, 10)
     End Sub
@@ -514,7 +514,7 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
     ''' The total box takes no typed digits. Backspace clears the total together with all six parts
     ''' so they stay consistent, and every other key is swallowed.
     ''' </summary>
-    Private Sub txtPropertyRight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtPropertyRight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPropertyRight.KeyPress
         If e.KeyChar = ChrW(Keys.Back) Then
             txtPropertyRight.Text = ""
             txtInternationalStandard.Text = ""
@@ -529,7 +529,7 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
 
     End Sub
 
-    Private Sub txtPlanAndFundName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtPlanAndFundName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPlanAndFundName.KeyUp
         ' Shows the characters left. For example, with MaxLength 300 and 120 typed, the label
         ' reads 180. MaxLength counts characters, not bytes.
         Dim number As Integer = txtPlanAndFundName.MaxLength - txtPlanAndFundName.Text.Length
@@ -540,61 +540,61 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
     ''' <summary>
     ''' Same update as on KeyUp, so pasted or program-set text also refreshes the count.
     ''' </summary>
-    Private Sub txtPlanAndFundName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPlanAndFundName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPlanAndFundName.TextChanged
         Dim number As Integer = txtPlanAndFundName.MaxLength - txtPlanAndFundName.Text.Length
         Dim str As String = "计划、基金名称和编号：（限输入" + number.ToString + "字）"
         Label22.Text = str
     End Sub
 
-    Private Sub txtInternationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtInternationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtInternationalStandard.KeyPress
         Call UtilsModule.CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtNationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtNationalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNationalStandard.KeyPress
         Call UtilsModule.CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtOccupationStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtOccupationStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOccupationStandard.KeyPress
         Call UtilsModule.CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtLocalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtLocalStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLocalStandard.KeyPress
         Call UtilsModule.CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtEnterpriseStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtEnterpriseStandard_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEnterpriseStandard.KeyPress
         Call UtilsModule.CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtOtherPropertyRights_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtOtherPropertyRights_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOtherPropertyRights.KeyPress
         Call UtilsModule.CheckInputIsInteger(sender, e, 10)
     End Sub
 
-    Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
         Call computeProjectRight()
     End Sub
 
-    Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
         Call computeProjectRight()
     End Sub
 
-    Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
         Call computeProjectRight()
     End Sub
 
-    Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
         Call computeProjectRight()
     End Sub
 
-    Private Sub txtLocalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtLocalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLocalStandard.LostFocus
         Call computeProjectRight()
     End Sub
 
-    Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnterpriseStandard.LostFocus
         Call computeProjectRight()
     End Sub
 
-    Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOtherPropertyRights.LostFocus
         Call computeProjectRight()
     End Sub
 
@@ -651,59 +651,59 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
         End If
     End Sub
 
-    Private Sub txtChineseName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtChineseName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtChineseName.KeyPress
         ' These text fields are limited at typing time here and trimmed again in their TextChanged
         ' handlers.
         Call UtilsModule.CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtEnglishName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtEnglishName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEnglishName.KeyPress
         Call UtilsModule.CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtSubHeading_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSubHeading_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSubHeading.KeyPress
         Call UtilsModule.CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtRecNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtRecNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRecNo.KeyPress
         Call UtilsModule.CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtSecReviewMechanism_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSecReviewMechanism_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecReviewMechanism.KeyPress
         Call UtilsModule.CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtTechnicalField_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtTechnicalField_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTechnicalField.KeyPress
         Call UtilsModule.CheckInputMaxBytes(sender, e)
     End Sub
 
-    Private Sub txtRecTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtRecTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRecTime.KeyPress
         ' Only Enter is blocked in the date boxes, and every other key reaches the box.
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtSecretDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSecretDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecretDate.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtStartTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtStartTime_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStartTime.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtComplete_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtComplete_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtComplete.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
         End If
     End Sub
 
 
-    Private Sub txtChineseName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtChineseName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChineseName.TextChanged
         Dim cltTextBox As TextBox = DirectCast(sender, TextBox)
         ' Writing back to Text raises TextChanged again for this box. bSubstring must return its
         ' input unchanged once it is within MaxLength, or the handler keeps re-entering. Setting
@@ -711,27 +711,27 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
         cltTextBox.Text = bSubstring(cltTextBox.Text, cltTextBox.MaxLength)
     End Sub
 
-    Private Sub txtEnglishName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEnglishName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnglishName.TextChanged
         Dim cltTextBox As TextBox = DirectCast(sender, TextBox)
         cltTextBox.Text = bSubstring(cltTextBox.Text, cltTextBox.MaxLength)
     End Sub
 
-    Private Sub txtSubHeading_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSubHeading_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubHeading.TextChanged
         Dim cltTextBox As TextBox = DirectCast(sender, TextBox)
         cltTextBox.Text = bSubstring(cltTextBox.Text, cltTextBox.MaxLength)
     End Sub
 
-    Private Sub txtRecNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRecNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecNo.TextChanged
         Dim cltTextBox As TextBox = DirectCast(sender, TextBox)
         cltTextBox.Text = bSubstring(cltTextBox.Text, cltTextBox.MaxLength)
     End Sub
 
-    Private Sub txtSecReviewMechanism_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSecReviewMechanism_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecReviewMechanism.TextChanged
         Dim cltTextBox As TextBox = DirectCast(sender, TextBox)
         cltTextBox.Text = bSubstring(cltTextBox.Text, cltTextBox.MaxLength)
     End Sub
 
-    Private Sub txtTechnicalField_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtTechnicalField_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTechnicalField.TextChanged
         Dim cltTextBox As TextBox = DirectCast(sender, TextBox)
         cltTextBox.Text = bSubstring(cltTextBox.Text, cltTextBox.MaxLength)
     End Sub
