@@ -22,7 +22,8 @@ Public Class Dialogs
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
-        For Each form As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+        ' The newest window first: a message box over a dialog is answered before the dialog.
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             If Not form.Modal OrElse Not form.Visible Then Continue For
             Dim textField As FieldInfo = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If textField IsNot Nothing Then
