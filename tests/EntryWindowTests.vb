@@ -1,0 +1,136 @@
+Imports Microsoft.Office.Interop
+
+''' <summary>
+''' The entry windows (J2, J3) as the document's macros open them through PeltaFenCom.
+''' </summary>
+Public Class EntryWindowTests
+
+    Public Shared ReadOnly Property Entries As IEnumerable(Of Object())
+        Get
+            Return {
+                New Object() {"test30", "1", GetType(FrmHighNaturalScience), 10},
+                New Object() {"test2", "2", GetType(FrmHighTechnicalInvention), 10},
+                New Object() {"ShowHighTechnologyProgress", "3", GetType(FrmHighTechnologyProgress), 10},
+                New Object() {"ShowHighTechnologyProgress2", "4", GetType(FrmHighTechnologyProgress), 10},
+                New Object() {"ShowHighPatent", "5", GetType(FrmHighPatent), 9},
+                New Object() {"test3", "A", GetType(FrmReportNaturalScience), 10},
+                New Object() {"test4", "B", GetType(FrmReportTechnicalInvention), 10},
+                New Object() {"test5", "C", GetType(FrmReportTechnologyProgress), 10}}
+        End Get
+    End Property
+
+    <Theory, MemberData(NameOf(Entries))>
+    Public Sub EachEntryOpensItsWindowWithEverySection(entry As String, docType As String, formType As Type, sections As Integer)
+        Dim doc = OpenTemplate(docType)
+        CallByName(New PeltaFenCom(), entry, CallType.Method, doc, docType)
+        Dim form As FrmRecommendation = Assert.IsAssignableFrom(Of FrmRecommendation)(g_form)
+        Try
+            Assert.IsType(formType, form)
+            Assert.Equal(sections, _UCTables.Count)
+            If docType = "4" Then Assert.Equal("高等学校科技进步奖(推广类)推荐书", form.Text)
+            For Each node In AllNodes(form.tvContent.Nodes).Where(Function(n) n.Tag IsNot Nothing)
+                form.tvContent.SelectedNode = node
+                Assert.Same(_UCTables(CInt(node.Tag)), form.pnlContent.Controls(0))
+                Assert.Equal("编辑", form.btnEdit.Text)
+            Next
+        Finally
+            form.Close()
+        End Try
+        Assert.Null(g_form)
+    End Sub
+
+    <Fact>
+    Public Sub AnotherTypeIsRefusedWhileAWindowIsOpen()
+        Dim doc = OpenTemplate("2")
+        Dim com As New PeltaFenCom()
+        com.test2(doc, "2")
+        Dim form = g_form
+        Try
+            Using dialogs As New Dialogs()
+                com.test3(doc, "A")
+                com.test2(doc, "2")
+                Assert.Equal(1, dialogs.Messages.Count)
+                Assert.StartsWith("当前已经打开其他推荐书的填写窗口", dialogs.Messages(0))
+            End Using
+            Assert.Same(form, g_form)
+            Assert.Equal("2", g_docType)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GridSectionRowsAreEditedAndSavedIntoTheTables()
+        Dim doc = OpenTemplate("2")
+        Call New PeltaFenCom().test2(doc, "2")
+        Dim form As FrmRecommendation = g_form
+        Try
+            Dim node = AllNodes(form.tvContent.Nodes).First(Function(n) n.Text = "五、本项目成果曾获科技奖励情况")
+            form.tvContent.SelectedNode = node
+            Dim award As UcCommonWinAward = form.pnlContent.Controls(0)
+
+            ' 编辑 on an empty grid adds the first row; 保存 refuses it while its name is empty.
+            form.btnEdit.PerformClick()
+            Assert.Equal("取消", form.btnEdit.Text)
+            Using dialogs As New Dialogs()
+                form.btnSave.PerformClick()
+                Assert.Equal({"序号1的获奖名称不能为空"}, dialogs.Messages.ToArray())
+            End Using
+            For i = 1 To 15
+                If i > 1 Then form.btnAdd.PerformClick()
+                award.txtName.Text = "成果" & i
+                award.txtAward.Text = "奖项" & i
+            Next
+            form.btnMoveUp.PerformClick()
+            form.btnDel.PerformClick()
+            Assert.Equal(14, award.DataGridView1.Rows.Count)
+            Assert.Equal("成果15", award.DataGridView1.Rows(13).Cells(1).Value)
+
+            ' Saving writes 13 entries a table and grows the section by one page for the 14th.
+            form.btnSave.PerformClick()
+            Assert.Equal("编辑", form.btnEdit.Text)
+            Dim tables = New BookMarksRange("本项目成果曾获科技奖励情况", "六、完成人情况表").Tables()
+            Assert.Equal(2, tables.Count)
+            Assert.Equal("成果1", filterWordTableText(tables(1).Cell(2, 1).Range.Text))
+            Assert.Equal("成果15", filterWordTableText(tables(2).Cell(2, 1).Range.Text))
+            Assert.Equal("奖项15", filterWordTableText(tables(2).Cell(2, 3).Range.Text))
+
+            ' The window saved the document: the file holds the same rows.
+            g_doc = Reopen(doc)
+            tables = New BookMarksRange("本项目成果曾获科技奖励情况", "六、完成人情况表").Tables()
+            Assert.Equal("成果15", filterWordTableText(tables(2).Cell(2, 1).Range.Text))
+            g_doc = doc
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClosingWhileASectionIsEditedIsRefused()
+        Dim doc = OpenTemplate("A")
+        Call New PeltaFenCom().test3(doc, "A")
+        Dim form As FrmRecommendation = g_form
+        form.tvContent.SelectedNode = form.tvContent.Nodes(0)
+        form.btnEdit.PerformClick()
+        form.tvContent.SelectedNode = form.tvContent.Nodes(1)
+        Using dialogs As New Dialogs()
+            form.Close()
+            Assert.StartsWith("《一、项目基本情况》正在编辑中", dialogs.Messages.Single())
+        End Using
+        Assert.Same(form, g_form)
+        Assert.Same(form.tvContent.Nodes(0), form.tvContent.SelectedNode)
+        Assert.Equal("取消", form.btnEdit.Text)
+        form.btnEdit.PerformClick()
+        form.Close()
+        Assert.Null(g_form)
+    End Sub
+
+    Private Shared Function AllNodes(nodes As TreeNodeCollection) As List(Of TreeNode)
+        Dim list As New List(Of TreeNode)
+        For Each node As TreeNode In nodes
+            list.Add(node)
+            list.AddRange(AllNodes(node.Nodes))
+        Next
+        Return list
+    End Function
+End Class
