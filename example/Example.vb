@@ -10,8 +10,8 @@ Module Example
     Dim doc As Word.Document
     Dim docType As String
     ReadOnly com As New PeltaFenCom()
-    ReadOnly window As New Form With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .StartPosition = FormStartPosition.CenterScreen}
-    ReadOnly bar As New FlowLayoutPanel With {.AutoSize = True}
+    Dim window As Form
+    Dim bar As FlowLayoutPanel
 
     Function Main(args As String()) As Integer
         If args.Length <> 2 OrElse Array.IndexOf(New String() {"1", "2", "3", "4", "5", "A", "B", "C"}, args(0)) < 0 Then
@@ -37,7 +37,8 @@ Module Example
 
         doc = Word.Document.Open(docFile)
         com.addbutton(doc, docType)
-        window.Text = doc.Name & " - Word"
+        window = New Form With {.Text = doc.Name & " - Word", .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .StartPosition = FormStartPosition.CenterScreen}
+        bar = New FlowLayoutPanel With {.AutoSize = True}
         window.Controls.Add(bar)
         ShowButtons()
         Application.Run(window)
