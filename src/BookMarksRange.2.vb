@@ -3,9 +3,13 @@ Imports Microsoft.Office.Interop
 Partial Public Class BookMarksRange
 
     ''' <summary>
-    ''' The first table at or after the start bookmark, Nothing when there is none.
+    ''' The first table at or after the start bookmark, Nothing when there is none or the document
+    ''' has no such bookmark.
     ''' </summary>
     Public Function Table() As Word.Table
+        If Not g_doc.Bookmarks.Exists(bookMarkStart) Then
+            Return Nothing
+        End If
         Dim tables As Word.Tables = g_doc.Range(BookmarkStartPosition(bookMarkStart)).Tables
         If tables.Count = 0 Then
             Return Nothing

@@ -30,7 +30,9 @@ Public Class Dialogs
                 Messages.Add(CStr(textField.GetValue(form)))
                 form.Close()
             ElseIf answers.Count > 0 Then
-                answers.Dequeue()(form)
+                ' Run outside the tick: Mono does not tick again while a tick handler waits in a
+                ' message box.
+                form.BeginInvoke(answers.Dequeue(), form)
             Else
                 form.Close()
             End If

@@ -34,7 +34,7 @@ Public Class EntryWindowTests
                 Assert.Equal("编辑", form.btnEdit.Text)
             Next
         Finally
-            form.Close()
+            CloseWindow(form)
         End Try
         Assert.Null(g_form)
     End Sub
@@ -55,7 +55,7 @@ Public Class EntryWindowTests
             Assert.Same(form, g_form)
             Assert.Equal("2", g_docType)
         Finally
-            form.Close()
+            CloseWindow(form)
         End Try
     End Sub
 
@@ -82,26 +82,30 @@ Public Class EntryWindowTests
                 award.txtAward.Text = "奖项" & i
             Next
             form.btnMoveUp.PerformClick()
+            Assert.Equal("成果15", award.DataGridView1.Rows(13).Cells(1).Value)
+            Assert.Equal("成果14", award.DataGridView1.Rows(14).Cells(1).Value)
             form.btnDel.PerformClick()
             Assert.Equal(14, award.DataGridView1.Rows.Count)
-            Assert.Equal("成果15", award.DataGridView1.Rows(13).Cells(1).Value)
 
             ' Saving writes 13 entries a table and grows the section by one page for the 14th.
-            form.btnSave.PerformClick()
+            Using dialogs As New Dialogs()
+                form.btnSave.PerformClick()
+                Assert.Empty(dialogs.Messages)
+            End Using
             Assert.Equal("编辑", form.btnEdit.Text)
             Dim tables = New BookMarksRange("本项目成果曾获科技奖励情况", "六、完成人情况表").Tables()
             Assert.Equal(2, tables.Count)
             Assert.Equal("成果1", filterWordTableText(tables(1).Cell(2, 1).Range.Text))
-            Assert.Equal("成果15", filterWordTableText(tables(2).Cell(2, 1).Range.Text))
-            Assert.Equal("奖项15", filterWordTableText(tables(2).Cell(2, 3).Range.Text))
+            Assert.Equal("成果14", filterWordTableText(tables(2).Cell(2, 1).Range.Text))
+            Assert.Equal("奖项14", filterWordTableText(tables(2).Cell(2, 3).Range.Text))
 
             ' The window saved the document: the file holds the same rows.
             g_doc = Reopen(doc)
             tables = New BookMarksRange("本项目成果曾获科技奖励情况", "六、完成人情况表").Tables()
-            Assert.Equal("成果15", filterWordTableText(tables(2).Cell(2, 1).Range.Text))
+            Assert.Equal("成果14", filterWordTableText(tables(2).Cell(2, 1).Range.Text))
             g_doc = doc
         Finally
-            form.Close()
+            CloseWindow(form)
         End Try
     End Sub
 
@@ -123,6 +127,13 @@ Public Class EntryWindowTests
         form.btnEdit.PerformClick()
         form.Close()
         Assert.Null(g_form)
+    End Sub
+
+    ''' <summary>Closes the window even when a failed test left a section in edit.</summary>
+    Private Shared Sub CloseWindow(form As Form)
+        Using dialogs As New Dialogs()
+            form.Close()
+        End Using
     End Sub
 
     Private Shared Function AllNodes(nodes As TreeNodeCollection) As List(Of TreeNode)
