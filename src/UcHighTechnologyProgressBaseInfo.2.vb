@@ -348,6 +348,38 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         init()
     End Sub
 
+    Private Sub txtRecUnit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecUnit.GotFocus
+        SetSelectedCtrl(txtRecUnit, lblRecUnitCode, False, PeltaFen.g_tvCode)
+        Dim strValue As String
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
+        strValue = txtRecUnit.Tag
+        getNode(strValue, PeltaFen.g_tvCode, Nothing, True)
+    End Sub
+
+    Private Sub txtSubject1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubject1.GotFocus
+        SetSelectedCtrl(txtSubject1, txtCode1, False, PeltaFen.g_tvCode)
+        Dim strValue As String
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
+        strValue = txtSubject1.Tag
+        getNode(strValue, PeltaFen.g_tvCode, Nothing, True)
+    End Sub
+
+    Private Sub txtSubject2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubject2.GotFocus
+        SetSelectedCtrl(txtSubject2, txtCode2, False, PeltaFen.g_tvCode)
+        Dim strValue As String
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
+        strValue = txtSubject1.Tag
+        getNode(strValue, PeltaFen.g_tvCode, Nothing, True)
+    End Sub
+
+    Private Sub txtPublish_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPublish.GotFocus
+        SetSelectedCtrl(txtPublish, lblPublishCode, False, PeltaFen.g_tvCode)
+        Dim strValue As String
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
+        strValue = txtPublish.Tag
+        getNode(strValue, PeltaFen.g_tvCode, Nothing, False)
+    End Sub
+
     Private Sub txtSecrecyLevel_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecrecyLevel.GotFocus
         SetSelectedCtrl(txtSecrecyLevel, lblSecrecyLevelCode, False, PeltaFen.g_tvCode)
 

@@ -408,6 +408,54 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
         SetSelectedCtrl(Nothing, Nothing, False, g_tvCode)
         g_lblHint.Text = "按""年月日（YYYY-MM-DD）""格式填写，如果不清楚具体日期，请将""日（DD）""填写为""01""。"
     End Sub
+    Private Sub txtRecUnit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecUnit.GotFocus
+        SetSelectedCtrl(txtRecUnit, lblRecUnitCode, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
+        Dim curString As String = CStr(txtRecUnit.Tag)
+        getNode(curString, g_tvCode, Nothing, False)
+    End Sub
+    Private Sub txtSubject1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubject1.GotFocus
+        SetSelectedCtrl(txtSubject1, txtCode1, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
+        Dim curString As String = CStr(txtSubject1.Tag)
+        getNode(curString, g_tvCode, Nothing, True)
+    End Sub
+    Private Sub txtSubject2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubject2.GotFocus
+        SetSelectedCtrl(txtSubject2, txtCode2, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
+        Dim curString As String = CStr(txtSubject1.Tag)
+        getNode(curString, g_tvCode, Nothing, True)
+    End Sub
+    Private Sub txtPublish_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPublish.GotFocus
+        SetSelectedCtrl(txtPublish, lblPublishCode, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
+        Dim curString As String = CStr(txtPublish.Tag)
+        getNode(curString, g_tvCode, Nothing, False)
+    End Sub
+    Private Sub txtSecrecyLevel_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecrecyLevel.GotFocus
+        SetSelectedCtrl(txtSecrecyLevel, lblSecrecyLevelCode, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
+        Dim curString As String = CStr(txtSecrecyLevel.Tag)
+        getNode(curString, g_tvCode, Nothing, False)
+    End Sub
+    Private Sub txtReviewGroup_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtReviewGroup.GotFocus
+        SetSelectedCtrl(txtReviewGroup, lblReviewGroup, False, g_tvCode)
+        g_lblHint.Text = "参看推荐书填写说明。"
+        Dim curString As String = CStr(txtReviewGroup.Tag)
+        getNode(curString, g_tvCode, Nothing, False)
+    End Sub
+    Private Sub txtCountryReviewGroup_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCountryReviewGroup.GotFocus
+        SetSelectedCtrl(txtCountryReviewGroup, lblCountryReviewGroup, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
+        Dim curString As String = CStr(txtCountryReviewGroup.Tag)
+        getNode(curString, g_tvCode, Nothing, False)
+    End Sub
+    Private Sub txtIndustry_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIndustry.GotFocus
+        SetSelectedCtrl(txtIndustry, lblIndustryCode, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边字母为代码，对应汉字为填写内容），鼠标单击输入，系统将自动在栏目中填入相应内容。"
+        Dim curString As String = CStr(txtIndustry.Tag)
+        getNode(curString, g_tvCode, Nothing, False)
+    End Sub
 
 
     ''' <summary>

@@ -339,6 +339,34 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
     ''' Code fields set the selected control and its code label, then open the code list using the
     ''' node key held in the box's Tag.
     ''' </summary>
+    Private Sub txtRecUnit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecUnit.GotFocus
+        Call UtilsModule.SetSelectedCtrl(txtRecUnit, lblRecUnitCode, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
+        Dim strTag As String = txtRecUnit.Tag
+        Call UtilsModule.getNode(strTag, g_tvCode, Nothing, False)
+    End Sub
+
+    Private Sub txtSubject1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubject1.GotFocus
+        Call UtilsModule.SetSelectedCtrl(txtSubject1, txtCode1, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
+        Dim strTag As String = txtSubject1.Tag
+        Call UtilsModule.getNode(strTag, g_tvCode, Nothing, True)
+    End Sub
+
+    Private Sub txtSubject2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSubject2.GotFocus
+        Call UtilsModule.SetSelectedCtrl(txtSubject2, txtCode2, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），可用鼠标单击输入，系统将自动在栏目中填入相应内容。要求尽可能填写到三级学科，在没有三级学科情况下填写二级学科。学科代码栏系统将自动填写。"
+        Dim strTag As String = txtSubject1.Tag
+        Call UtilsModule.getNode(strTag, g_tvCode, Nothing, True)
+    End Sub
+
+    Private Sub txtPublish_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPublish.GotFocus
+        Call UtilsModule.SetSelectedCtrl(txtPublish, lblPublishCode, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"
+        Dim strTag As String = txtPublish.Tag
+        Call UtilsModule.getNode(strTag, g_tvCode, Nothing, False)
+    End Sub
+
     Private Sub txtSecrecyLevel_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSecrecyLevel.GotFocus
         Call UtilsModule.SetSelectedCtrl(txtSecrecyLevel, lblSecrecyLevelCode, False, g_tvCode)
         g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。"

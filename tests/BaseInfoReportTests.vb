@@ -86,10 +86,18 @@ Public Class BaseInfoReportTests
         Dim node As TreeNode = g_tvCode.Nodes(0)
         selectedCtrl.Text = node.Tag
         selectedCtrl2.Text = node.Name
+        ' 学科1 is a tree: only a leaf carries the name.
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uc.txtSubject1, {EventArgs.Empty})
+        Assert.Same(uc.txtSubject1, selectedCtrl)
+        node = g_tvCode.Nodes(0).Nodes(0)
+        selectedCtrl.Text = node.Tag
+        selectedCtrl2.Text = node.Name
         Using New Dialogs()
             Assert.True(CType(uc, IUserControl).Save())
         End Using
         Assert.Equal("一等奖", GetBookmarkContent("奖励类别"))
         Assert.Equal("1", GetBookmarkContent("奖励类别代码"))
+        Assert.Equal("代数学", GetBookmarkContent("学科分类名称1"))
+        Assert.Equal("11014", GetBookmarkContent("学科分类代码1"))
     End Sub
 End Class
