@@ -32,17 +32,7 @@ Public Class ProtectionTests
         Dim doc = OpenTemplate("2")
         Dim com As New PeltaFenCom()
         com.addbutton(doc, "2")
-        InputDocByBookmark("项目名称中文名", "新型复合材料")
-        InputDocByBookmark("推荐号", "0001-201")
-        InputDocByBookmark("学校代码", "0001")
-        InputDocByBookmark("项目密级代码", "9")
-        Dim human = New BookMarksRange("六、完成人情况表", "七、完成单位情况表").Tables()(1)
-        human.Cell(1, 2).Range.Text = "张三"
-        human.Cell(1, 7).Range.Text = "1"
-        Dim unit = New BookMarksRange("七、完成单位情况表", "八、推荐单位意见").Tables()(1)
-        unit.Cell(1, 2).Range.Text = "北京大学"
-        unit.Cell(2, 2).Range.Text = "1"
-        doc.Save()
+        FillRequiredParts(doc, "0001-201", "六、完成人情况表", "七、完成单位情况表", "八、推荐单位意见")
 
         Using dialogs As New Dialogs()
             dialogs.Answer(Sub(form) Confirm(form, "abc", "abd"))
@@ -80,6 +70,45 @@ Public Class ProtectionTests
         Assert.Equal("检查保护", doc.CommandBars("My_Custom_Bar").Controls(2).Caption)
         Assert.Equal(0, doc.Shapes.Count)
         Assert.Equal(Word.WdProtectionType.wdAllowOnlyFormFields, doc.ProtectionType)
+    End Sub
+
+    ''' <summary>Each doc type's own readers in DoCheck run through on a form with its required parts.</summary>
+    <Theory>
+    <InlineData("1", "0001-101", "七、完成人情况表", "八、完成单位情况表", "九、推荐单位意见")>
+    <InlineData("5", "0001-501", "六、发明人情况表", "七、专利权人情况表", "八、推荐单位意见")>
+    <InlineData("A", "0001-A01", "七、主要完成人情况表", "八、完成单位情况表", "九、推荐单位意见")>
+    <InlineData("B", "0001-B01", "六、主要完成人情况表", "七、主要完成单位情况表", "八、推荐单位意见")>
+    Public Sub EachDocTypePassesTheCheckWithItsRequiredParts(docType As String, recNo As String, humans As String, units As String, after As String)
+        Dim doc = OpenTemplate(docType)
+        FillRequiredParts(doc, recNo, humans, units, after)
+        g_ProjectInfo = Nothing
+        Dim asked As Form = Nothing
+        Using dialogs As New Dialogs()
+            dialogs.Answer(Sub(form)
+                               asked = form
+                               form.Close()
+                           End Sub)
+            Call New PeltaFenCom().CheckProtectionDoc(docType)
+            Assert.Empty(dialogs.Messages)
+        End Using
+        Assert.IsType(Of FrmCheckProtection)(asked)
+        Assert.Equal(docType, g_ProjectInfo.ProBasicInfo.DocType)
+        Assert.Equal("张三", g_ProjectInfo.CompleteHumans.Single().Name)
+        Assert.Equal("北京大学", g_ProjectInfo.CompleteUnits.Single().Company)
+    End Sub
+
+    Private Shared Sub FillRequiredParts(doc As Word.Document, recNo As String, humans As String, units As String, after As String)
+        InputDocByBookmark("项目名称中文名", "新型复合材料")
+        InputDocByBookmark("推荐号", recNo)
+        InputDocByBookmark("学校代码", "0001")
+        InputDocByBookmark("项目密级代码", "9")
+        Dim human = New BookMarksRange(humans, units).Tables()(1)
+        human.Cell(1, 2).Range.Text = "张三"
+        human.Cell(1, 7).Range.Text = "1"
+        Dim unit = New BookMarksRange(units, after).Tables()(1)
+        unit.Cell(1, 2).Range.Text = "北京大学"
+        unit.Cell(2, 2).Range.Text = "1"
+        doc.Save()
     End Sub
 
     Private Shared Sub Confirm(form As Form, password As String, retype As String)
