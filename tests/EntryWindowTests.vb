@@ -110,6 +110,36 @@ Public Class EntryWindowTests
     End Sub
 
     <Fact>
+    Public Sub TheCodeTreeFillsSingleAndMultipleChoiceFields()
+        Dim doc = OpenTemplate("2")
+        Call New PeltaFenCom().test2(doc, "2")
+        Dim form As FrmRecommendation = g_form
+        Try
+            Dim info As UcCommonBaseInfo = form.pnlContent.Controls(0)
+            form.btnEdit.PerformClick()
+            ' Single choice: a click on a code writes its name into the field and the code beside it.
+            Raise(info.txtSubject1, "OnGotFocus")
+            form.tvCode.SelectedNode = form.tvCode.Nodes(1).Nodes("14030")
+            Assert.Equal("光学", info.txtSubject1.Text)
+            Assert.Equal("14030", info.txtCode1.Text)
+            ' 查询 lists the codes whose name or code holds the text.
+            form.txtQuery.Text = "代数"
+            form.btnQuery.PerformClick()
+            Assert.Equal("11014-代数学", form.tvCode.Nodes.Cast(Of TreeNode)().Single().Text)
+            ' Multiple choice (task source): checking a node checks the codes under it.
+            Raise(info.txtSource, "OnClick")
+            Assert.True(form.tvCode.CheckBoxes)
+            form.tvCode.Nodes("B").Checked = True
+            form.tvCode.Nodes("D").Checked = True
+            Assert.Equal("B-部委计划;D1-国家自然科学基金;D2-其他基金;", info.txtSource.Text)
+            Assert.Equal("B,D1,D2", info.lblSourceCode.Text)
+            Assert.Equal(info.txtSource.Text, g_multipleChooseStr)
+        Finally
+            CloseWindow(form)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ClosingWhileASectionIsEditedIsRefused()
         Dim doc = OpenTemplate("A")
         Call New PeltaFenCom().test3(doc, "A")
@@ -134,6 +164,11 @@ Public Class EntryWindowTests
         Using dialogs As New Dialogs()
             form.Close()
         End Using
+    End Sub
+
+    ''' <summary>Raises a control's event as a person's click or focus would.</summary>
+    Private Shared Sub Raise(control As Control, method As String)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
     Private Shared Function AllNodes(nodes As TreeNodeCollection) As List(Of TreeNode)
