@@ -123,10 +123,12 @@ Partial Public MustInherit Class FrmRecommendation
     End Sub
 
     ''' <summary>
-    ''' 单选：点击有名称的代码，名称填入当前栏目，代码填入对应的隐藏栏目。
+    ''' 单选：点击有名称的代码，名称填入当前栏目，代码填入对应的隐藏栏目。Only a node the user selects
+    ''' in the tree counts: emptying the tree for the next field also selects a node. (Mono gives
+    ''' every AfterSelect TreeViewAction.Unknown, so the tree's focus tells the user's selection.)
     ''' </summary>
     Private Sub tvCode_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles tvCode.AfterSelect
-        If tvCode.CheckBoxes Or IsEmpty(e.Node.Tag) Or selectedCtrl Is Nothing Then
+        If tvCode.CheckBoxes Or IsEmpty(e.Node.Tag) Or selectedCtrl Is Nothing Or Not tvCode.Focused Then
             Return
         End If
         If Not selectedCtrl.Enabled Then

@@ -344,31 +344,31 @@ Partial Public Class UcCommonBaseInfo
     ''' does nothing.
     ''' </summary>
     Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtLocalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLocalStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnterpriseStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOtherPropertyRights.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     ''' <summary>

@@ -510,6 +510,8 @@ Public Class UcCommonCompleteUnit
             txtPostalCode.Text = DataGridView1.Rows(selectedIndex).Cells(9).Value
             txtEmail.Text = DataGridView1.Rows(selectedIndex).Cells(10).Value
             txtContribute.Text = DataGridView1.Rows(selectedIndex).Cells(11).Value
+            lblCompanyAddressCode.Text = DataGridView1.Rows(selectedIndex).Cells(12).Value
+            lblCompanyNatureCode.Text = DataGridView1.Rows(selectedIndex).Cells(13).Value
 
         ElseIf DataGridView1.Rows.Count = 0 Then
             selectedIndex = 0
@@ -525,6 +527,8 @@ Public Class UcCommonCompleteUnit
             txtPostalCode.Text = ""
             txtEmail.Text = ""
             txtContribute.Text = ""
+            lblCompanyAddressCode.Text = ""
+            lblCompanyNatureCode.Text = ""
         End If
 
     End Sub

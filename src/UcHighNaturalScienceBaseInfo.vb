@@ -575,29 +575,29 @@ Partial Public Class UcHighNaturalScienceBaseInfo
         CheckInputIsInteger(sender, e, 10)
     End Sub
     Private Sub txtPropertyRight_LostFocus(sender As Object, e As EventArgs) Handles txtPropertyRight.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
     Private Sub txtOccupationStandard_LostFocus(sender As Object, e As EventArgs) Handles txtOccupationStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtNationalStandard_LostFocus(sender As Object, e As EventArgs) Handles txtNationalStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtInternationalStandard_LostFocus(sender As Object, e As EventArgs) Handles txtInternationalStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtLocalStandard_LostFocus(sender As Object, e As EventArgs) Handles txtLocalStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtEnterpriseStandard_LostFocus(sender As Object, e As EventArgs) Handles txtEnterpriseStandard.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
     Private Sub txtOtherPropertyRights_LostFocus(sender As Object, e As EventArgs) Handles txtOtherPropertyRights.LostFocus
-        computeProjectRight()
+        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     ''' <summary>

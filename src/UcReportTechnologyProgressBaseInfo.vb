@@ -408,6 +408,13 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
         Call UtilsModule.getNode(strTag, g_tvCode, Nothing, False)
     End Sub
 
+    Private Sub txtAwardCls_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAwardCls.GotFocus
+        Call UtilsModule.SetSelectedCtrl(txtAwardCls, lblAwardClsCode, False, g_tvCode)
+        g_lblHint.Text = "点击左下角项目列表选择栏中""代码""按钮，系统将显示标准代码（左边数字为代码，对应汉字为填写内容），用鼠标单击输入，系统将自动在栏目中填入相应内容。查看填写说明。"
+        Dim strTag As String = txtAwardCls.Tag
+        Call UtilsModule.getNode(strTag, g_tvCode, Nothing, False)
+    End Sub
+
     Private Sub txtTechnicalField_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTechnicalField.Click
         ' Passes the box but no code label, and does not call getNode.
         Call UtilsModule.SetSelectedCtrl(txtTechnicalField, Nothing, False, g_tvCode)
@@ -599,31 +606,31 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
     End Sub
 
     Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
-        Call computeProjectRight()
+        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
-        Call computeProjectRight()
+        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
-        Call computeProjectRight()
+        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
-        Call computeProjectRight()
+        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtLocalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLocalStandard.LostFocus
-        Call computeProjectRight()
+        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnterpriseStandard.LostFocus
-        Call computeProjectRight()
+        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOtherPropertyRights.LostFocus
-        Call computeProjectRight()
+        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
     End Sub
 
     ''' <summary>

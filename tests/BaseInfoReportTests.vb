@@ -75,6 +75,24 @@ Public Class BaseInfoReportTests
     End Sub
 
     <Fact>
+    Public Sub TypeCTakesItsAwardClassFromTheCodeTreeAndSaves()
+        OpenForm("C")
+        Dim uc As New UcReportTechnologyProgressBaseInfo()
+        Show(uc).Edit()
+        FillRequired(uc, "txtCountryReviewGroup", "材料科学", "lblCountryReviewGroup", "07")
+        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uc.txtAwardCls, {EventArgs.Empty})
+        Assert.Same(uc.txtAwardCls, selectedCtrl)
+        Dim node As TreeNode = g_tvCode.Nodes("2")
+        selectedCtrl.Text = node.Tag
+        selectedCtrl2.Text = node.Name
+        Using New Dialogs()
+            Assert.True(CType(uc, IUserControl).Save())
+        End Using
+        Assert.Equal("二等奖", GetBookmarkContent("奖励类别"))
+        Assert.Equal("2", GetBookmarkContent("奖励类别代码"))
+    End Sub
+
+    <Fact>
     Public Sub ACodeFieldFilledFromTheCodeTreeStoresNameAndCode()
         OpenForm("3")
         Dim uc As New UcHighTechnologyProgressBaseInfo()

@@ -119,6 +119,7 @@ Public Class EntryWindowTests
             form.btnEdit.PerformClick()
             ' Single choice: a click on a code writes its name into the field and the code beside it.
             Raise(info.txtSubject1, "OnGotFocus")
+            form.tvCode.Focus()
             form.tvCode.SelectedNode = form.tvCode.Nodes(1).Nodes("14030")
             Assert.Equal("光学", info.txtSubject1.Text)
             Assert.Equal("14030", info.txtCode1.Text)
@@ -134,6 +135,84 @@ Public Class EntryWindowTests
             Assert.Equal("B-部委计划;D1-国家自然科学基金;D2-其他基金;", info.txtSource.Text)
             Assert.Equal("B,D1,D2", info.lblSourceCode.Text)
             Assert.Equal(info.txtSource.Text, g_multipleChooseStr)
+        Finally
+            CloseWindow(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub APickedCodeStaysWhenTheNextFieldTakesFocus()
+        Dim doc = OpenTemplate("2")
+        Call New PeltaFenCom().test2(doc, "2")
+        Dim form As FrmRecommendation = g_form
+        Try
+            Dim info As UcCommonBaseInfo = form.pnlContent.Controls(0)
+            form.btnEdit.PerformClick()
+            Pick(form, info.txtPublish, "1")
+            ' The next field empties the tree, which selects another node by itself.
+            info.txtSecrecyLevel.Focus()
+            Assert.Equal("是", info.txtPublish.Text)
+            Assert.Equal("1", info.lblPublishCode.Text)
+            Assert.Same(info.txtSecrecyLevel, selectedCtrl)
+        Finally
+            CloseWindow(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnitsWithTheSameCodesAreEachSavedWithThem()
+        Dim doc = OpenTemplate("2")
+        Call New PeltaFenCom().test2(doc, "2")
+        Dim form As FrmRecommendation = g_form
+        Try
+            form.tvContent.SelectedNode = AllNodes(form.tvContent.Nodes).First(Function(n) n.Text = "七、完成单位情况表")
+            Dim unit As UcCommonCompleteUnit = form.pnlContent.Controls(0)
+            form.btnEdit.PerformClick()
+            For i = 1 To 2
+                If i > 1 Then form.btnAdd.PerformClick()
+                unit.txtCompany.Text = "单位" & i
+                Pick(form, unit.txtCompanyAddress, "11")
+                Pick(form, unit.txtCompanyNature, "1")
+                unit.txtLinkman.Text = "李四"
+                unit.txtLinkPhone.Text = "010-12345678"
+                unit.txtMobileTelephone.Text = "13800000000"
+                unit.txtEmail.Text = "a@b.cn"
+            Next
+            Using dialogs As New Dialogs()
+                ' A click on 保存 takes the focus from the code tree first.
+                form.btnSave.Focus()
+                form.btnSave.PerformClick()
+                Assert.Empty(dialogs.Messages)
+            End Using
+            For Each table In New BookMarksRange("七、完成单位情况表", "八、推荐单位意见").Tables()
+                Assert.Equal("11", filterWordTableText(table.Rows(1).Cells(5).Range.Text))
+                Assert.Equal("1", filterWordTableText(table.Rows(2).Cells(5).Range.Text))
+            Next
+        Finally
+            CloseWindow(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheStandardsPanelStaysOpenWhileItsBoxesAreFilledAndTotalsOnLeaving()
+        Dim doc = OpenTemplate("2")
+        Call New PeltaFenCom().test2(doc, "2")
+        Dim form As FrmRecommendation = g_form
+        Try
+            Dim info As UcCommonBaseInfo = form.pnlContent.Controls(0)
+            form.btnEdit.PerformClick()
+            info.txtPropertyRight.Focus()
+            Raise(info.txtPropertyRight, "OnClick")
+            For Each box In {info.txtInternationalStandard, info.txtEnterpriseStandard}
+                box.Focus()
+                Application.DoEvents()
+                Assert.True(info.pnlStandard.Visible)
+                box.Text = "2"
+            Next
+            info.txtChineseName.Focus()
+            Application.DoEvents()
+            Assert.False(info.pnlStandard.Visible)
+            Assert.Equal("4", info.txtPropertyRight.Text)
         Finally
             CloseWindow(form)
         End Try
@@ -164,6 +243,13 @@ Public Class EntryWindowTests
         Using dialogs As New Dialogs()
             form.Close()
         End Using
+    End Sub
+
+    ''' <summary>Enters a code field and clicks a code in the window's code tree, as a person does.</summary>
+    Private Shared Sub Pick(form As FrmRecommendation, field As Control, code As String)
+        field.Focus()
+        form.tvCode.Focus()
+        form.tvCode.SelectedNode = form.tvCode.Nodes.Find(code, True)(0)
     End Sub
 
     ''' <summary>Raises a control's event as a person's click or focus would.</summary>
