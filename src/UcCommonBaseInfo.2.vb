@@ -344,31 +344,31 @@ Partial Public Class UcCommonBaseInfo
     ''' does nothing.
     ''' </summary>
     Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtLocalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLocalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnterpriseStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOtherPropertyRights.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     ''' <summary>
@@ -382,7 +382,7 @@ Partial Public Class UcCommonBaseInfo
 
         ' The total is rebuilt only when none of the six component boxes has focus. Moving between
         ' them keeps the panel open, and the total is written once the user leaves the group.
-        If Not txtInternationalStandard.Focused And Not txtNationalStandard.Focused And Not txtOccupationStandard.Focused And Not txtLocalStandard.Focused And Not txtEnterpriseStandard.Focused And Not txtOtherPropertyRights.Focused Then
+        If Not txtInternationalStandard.ContainsFocus And Not txtNationalStandard.ContainsFocus And Not txtOccupationStandard.ContainsFocus And Not txtLocalStandard.ContainsFocus And Not txtEnterpriseStandard.ContainsFocus And Not txtOtherPropertyRights.ContainsFocus Then
             Dim InternationalStandard, NationalStandard, OccupationStandard As String
 
             InternationalStandard = txtInternationalStandard.Text

@@ -575,29 +575,29 @@ Partial Public Class UcHighNaturalScienceBaseInfo
         CheckInputIsInteger(sender, e, 10)
     End Sub
     Private Sub txtPropertyRight_LostFocus(sender As Object, e As EventArgs) Handles txtPropertyRight.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
     Private Sub txtOccupationStandard_LostFocus(sender As Object, e As EventArgs) Handles txtOccupationStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtNationalStandard_LostFocus(sender As Object, e As EventArgs) Handles txtNationalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtInternationalStandard_LostFocus(sender As Object, e As EventArgs) Handles txtInternationalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtLocalStandard_LostFocus(sender As Object, e As EventArgs) Handles txtLocalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtEnterpriseStandard_LostFocus(sender As Object, e As EventArgs) Handles txtEnterpriseStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
     Private Sub txtOtherPropertyRights_LostFocus(sender As Object, e As EventArgs) Handles txtOtherPropertyRights.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     ''' <summary>
@@ -608,7 +608,7 @@ Partial Public Class UcHighNaturalScienceBaseInfo
         ' Any of the six breakdown boxes holding focus stops the work, so moving between them
         ' keeps the panel open and the total unchanged. The total and the hide happen only once
         ' focus leaves the group.
-        If txtInternationalStandard.Focused = False And txtNationalStandard.Focused = False And txtOccupationStandard.Focused = False And txtLocalStandard.Focused = False And txtEnterpriseStandard.Focused = False And txtOtherPropertyRights.Focused = False Then
+        If txtInternationalStandard.ContainsFocus = False And txtNationalStandard.ContainsFocus = False And txtOccupationStandard.ContainsFocus = False And txtLocalStandard.ContainsFocus = False And txtEnterpriseStandard.ContainsFocus = False And txtOtherPropertyRights.ContainsFocus = False Then
             Dim internationalStandard As String = txtInternationalStandard.Text
             Dim nationStandard As String = txtNationalStandard.Text
             Dim occupationStandard As String = txtOccupationStandard.Text

@@ -659,31 +659,31 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
     ''' total is written.
     ''' </summary>
     Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtLocalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLocalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnterpriseStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOtherPropertyRights.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     '计算充足度
@@ -691,7 +691,7 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         ' Runs only when none of the six breakdown fields has focus, so tabbing from one to
         ' another does not close the panel early. The total field itself is not in this test, so
         ' leaving it also recomputes.
-        If txtInternationalStandard.Focused = False And txtNationalStandard.Focused = False And txtOccupationStandard.Focused = False And txtLocalStandard.Focused = False And txtEnterpriseStandard.Focused = False And txtOtherPropertyRights.Focused = False Then
+        If txtInternationalStandard.ContainsFocus = False And txtNationalStandard.ContainsFocus = False And txtOccupationStandard.ContainsFocus = False And txtLocalStandard.ContainsFocus = False And txtEnterpriseStandard.ContainsFocus = False And txtOtherPropertyRights.ContainsFocus = False Then
             ' CInt raises on non-numeric text, so this relies on the KeyPress filters having kept
             ' each field to whole numbers. Empty fields count as zero.
             Dim strCountry, strProvin, strIndustry, strCity, strFirm, strOtherPropertyRights As String

@@ -583,37 +583,37 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
     End Sub
 
     Private Sub txtPropertyRight_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
     Private Sub txtOccupationStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
     Private Sub txtNationalStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
     Private Sub txtInternationalStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
     Private Sub txtLocalStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLocalStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
     Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEnterpriseStandard.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
     Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtOtherPropertyRights.LostFocus
-        BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        computeProjectRight()
     End Sub
 
     Private Sub computeProjectRight()
         ' The sum runs only when none of the six category boxes has focus, so moving between them
         ' keeps the panel open. The total is written and the panel hidden only once focus leaves
         ' the whole group.
-        If txtInternationalStandard.Focused = False _
-            And txtNationalStandard.Focused = False _
-            And txtOccupationStandard.Focused = False _
-            And txtLocalStandard.Focused = False _
-            And txtEnterpriseStandard.Focused = False _
-            And txtOtherPropertyRights.Focused = False Then
+        If txtInternationalStandard.ContainsFocus = False _
+            And txtNationalStandard.ContainsFocus = False _
+            And txtOccupationStandard.ContainsFocus = False _
+            And txtLocalStandard.ContainsFocus = False _
+            And txtEnterpriseStandard.ContainsFocus = False _
+            And txtOtherPropertyRights.ContainsFocus = False Then
             Dim intNational As String = txtInternationalStandard.Text
             Dim internat As String = txtNationalStandard.Text
             Dim intSector As String = txtOccupationStandard.Text

@@ -606,31 +606,31 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
     End Sub
 
     Private Sub txtPropertyRight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPropertyRight.LostFocus
-        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        Call computeProjectRight()
     End Sub
 
     Private Sub txtOccupationStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOccupationStandard.LostFocus
-        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        Call computeProjectRight()
     End Sub
 
     Private Sub txtNationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNationalStandard.LostFocus
-        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        Call computeProjectRight()
     End Sub
 
     Private Sub txtInternationalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInternationalStandard.LostFocus
-        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        Call computeProjectRight()
     End Sub
 
     Private Sub txtLocalStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLocalStandard.LostFocus
-        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        Call computeProjectRight()
     End Sub
 
     Private Sub txtEnterpriseStandard_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnterpriseStandard.LostFocus
-        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        Call computeProjectRight()
     End Sub
 
     Private Sub txtOtherPropertyRights_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOtherPropertyRights.LostFocus
-        Call BeginInvoke(New MethodInvoker(AddressOf computeProjectRight))
+        Call computeProjectRight()
     End Sub
 
     ''' <summary>
@@ -639,8 +639,8 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
     ''' and the panel is hidden.
     ''' </summary>
     Private Sub computeProjectRight()
-        If txtInternationalStandard.Focused = False And txtNationalStandard.Focused = False And txtOccupationStandard.Focused = False And _
-        txtLocalStandard.Focused = False And txtEnterpriseStandard.Focused = False And txtOtherPropertyRights.Focused = False Then
+        If txtInternationalStandard.ContainsFocus = False And txtNationalStandard.ContainsFocus = False And txtOccupationStandard.ContainsFocus = False And _
+        txtLocalStandard.ContainsFocus = False And txtEnterpriseStandard.ContainsFocus = False And txtOtherPropertyRights.ContainsFocus = False Then
 
             Dim number1, number2, number3, number4, number5, number6 As String
             number1 = txtInternationalStandard.Text

@@ -205,12 +205,10 @@ Public Class EntryWindowTests
             Raise(info.txtPropertyRight, "OnClick")
             For Each box In {info.txtInternationalStandard, info.txtEnterpriseStandard}
                 box.Focus()
-                Application.DoEvents()
                 Assert.True(info.pnlStandard.Visible)
                 box.Text = "2"
             Next
             info.txtChineseName.Focus()
-            Application.DoEvents()
             Assert.False(info.pnlStandard.Visible)
             Assert.Equal("4", info.txtPropertyRight.Text)
         Finally
