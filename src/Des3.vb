@@ -31,7 +31,13 @@ Module Des3
         ' 创建CryptoStream，用DES算法解密MemoryStream中的数据
         Dim cs As CryptoStream = New CryptoStream(msDe, des.CreateDecryptor(key, iv), CryptoStreamMode.Read)
         Dim dataOut(data.Length) As Byte
-        cs.Read(dataOut, 0, dataOut.Length)
+        Dim total As Integer = 0
+        Dim n As Integer = cs.Read(dataOut, 0, dataOut.Length)
+        Do While n > 0
+            total += n
+            n = cs.Read(dataOut, total, dataOut.Length - total)
+        Loop
+        ReDim Preserve dataOut(total - 1)
         Return dataOut
     End Function
 End Module
