@@ -442,6 +442,7 @@ Partial Public Class PeltaFenCom
       End If
     Catch ex As Exception
       MsgBox(ex.Message, MsgBoxStyle.OkOnly, "提示")
+      Return False
     Finally
       ' This runs on every exit, including the early Return False and after a caught exception, so
       ' the document never stays in the unprotected state set at the start.
