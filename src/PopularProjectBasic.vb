@@ -25,8 +25,8 @@ Public Class PopularProjectBasic
                 ' Here the aliases subject1, subject2 and review_group hold looked-up names. The
                 ' codes stay in the *_code columns.
                 Dim sqlStr As String = "select *, (SELECT c.NAME FROM CODE c WHERE c.CODE = subject_code1 AND c.TAG='subject') AS subject1, (SELECT c.NAME FROM CODE c WHERE c.CODE = subject_code2 AND c.TAG='subject') AS subject2, (SELECT c.NAME FROM CODE c WHERE c.CODE = review_group_code AND c.TAG = 'reviewGroup') AS review_group from  hp_pop_progress"
-                Dim command As New SQLite.SQLiteCommand(sqlStr, DBHelper.GetConn)
-                Dim reader As SQLite.SQLiteDataReader = command.ExecuteReader()
+                Using command As New SQLite.SQLiteCommand(sqlStr, DBHelper.GetConn)
+                Using reader As SQLite.SQLiteDataReader = command.ExecuteReader()
                 ' Every row overwrites the same bean, so the last row wins.
                 While reader.Read
                     bean.ChName = reader("chinese_name").ToString
@@ -55,10 +55,14 @@ Public Class PopularProjectBasic
                     bean.StartTime = reader("start_time").ToString
                     bean.Complete = reader("complete").ToString
                 End While
+                End Using
+                End Using
 
             End If
         Catch ex As Exception
             alertMsg(ex.Message, "提示")
+        Finally
+            DBHelper.CloseConn()
         End Try
 
         ' The recommendation number is checked only when a recommending unit code exists.
