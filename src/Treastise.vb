@@ -78,8 +78,8 @@ Public Class Treastise
         Try
             If DBHelper.doOpenConn() Then
                 Dim sqlStr As String = "select * from ts_treatise_info "
-                Dim command As New SQLite.SQLiteCommand(sqlStr, DBHelper.GetConn)
-                Dim reader As SQLite.SQLiteDataReader = command.ExecuteReader()
+                Using command As New SQLite.SQLiteCommand(sqlStr, DBHelper.GetConn)
+                Using reader As SQLite.SQLiteDataReader = command.ExecuteReader()
                 While reader.Read
                     Dim tsTreatise As New Treastise
                     tsTreatise.Id = reader("id").ToString
@@ -92,6 +92,8 @@ Public Class Treastise
                     list.Add(tsTreatise)
                 End While
                 reader.Close()
+                End Using
+                End Using
             End If
         Catch ex As Exception
             alertMsg(ex.Message, "提示")
