@@ -13,6 +13,7 @@ Public Class UcAward
     Private tableRowStart As Integer = 2
     Private table As Microsoft.Office.Interop.Word.Table '摘要的表格 
     Private range As BookMarksRange
+    Private insertSucceeded As Boolean  'InsertToWord 是否全部完成
 #End Region
 
     ''' <summary>
@@ -137,12 +138,15 @@ Public Class UcAward
 
     '保存按钮点击
     Public Function Save() As Boolean Implements IUserControl.Save
-        ' Save returns True whenever Check passes. InsertToWord reports its own errors by message
-        ' box and does not return a result.
+        ' Save returns True when Check passes and InsertToWord completes. InsertToWord reports its
+        ' own errors by message box.
         If Check() = False Then
             Return False
         End If
         InsertToWord()
+        If Not insertSucceeded Then
+            Return False
+        End If
         ' Cancel reloads from the database, so after a save the grid shows the renumbered ids 1 to
         ' n.
         Cancel()
@@ -206,6 +210,10 @@ Public Class UcAward
         Dim awardTime As String
         Dim awardProject As String
         '-------------------------------------------------------------------------------------
+        If DataGridView1.Rows.Count > tableMaxRowCount Then
+            MsgBox("最多只能填写" & tableMaxRowCount & "条。", , "提示")
+            Return False
+        End If
         For i = 0 To DataGridView1.Rows.Count - 1
             index = DataGridView1.Rows(i).Cells(0).Value
             awardProject = DataGridView1.Rows(i).Cells(1).Value
@@ -317,12 +325,15 @@ Public Class UcAward
 
     ''' <summary>
     ''' The database rows are deleted first, before anything new is written. If an exception comes
-    ''' partway through, the message box is the only sign, and the table can be left holding only
-    ''' some of the rows.
+    ''' partway through, the database changes are rolled back, a message box is shown, and the Word
+    ''' table can be left holding only some of the rows.
     ''' </summary>
     Private Sub InsertToWord()
+        Dim trans As System.Data.IDbTransaction = Nothing
+        insertSucceeded = False
         Try
             If doOpenConn() Then
+                trans = GetConn.BeginTransaction()
                 '先清空数据库。
                 Dim strSQL As String = "delete from ts_award_info"
                 Dim delCmd As New System.Data.SQLite.SQLiteCommand(strSQL, GetConn)
@@ -346,8 +357,8 @@ Public Class UcAward
                 Dim department As String
                 Dim ranking As String
                 ' Grid row index maps to Word row tableRowStart + index. Grid row 0 goes to Word
-                ' row 2, and grid row 9 goes to Word row 11. Nothing here stops a grid of more
-                ' than ten rows, so an eleventh row would go past the cleared range.
+                ' row 2, and grid row 9 goes to Word row 11. Check stops a grid of more than ten
+                ' rows before this runs.
                 For index = 0 To iCount - 1
                     awardProject = DataGridView1.Rows(index).Cells(1).Value
                     awardTime = DataGridView1.Rows(index).Cells(2).Value
@@ -376,10 +387,16 @@ Public Class UcAward
                     table.Cell(Me.tableRowStart + index, 6).Range.Text = department
                     table.Cell(Me.tableRowStart + index, 7).Range.Text = ranking
                 Next
-                CloseConn()
+                trans.Commit()
+                insertSucceeded = True
             End If
         Catch ex As Exception
+            If trans IsNot Nothing Then
+                trans.Rollback()
+            End If
             MsgBox(ex.Message)
+        Finally
+            CloseConn()
         End Try
     End Sub
 
