@@ -392,29 +392,29 @@ Partial Public Class UcCommonBaseInfo
             enterpriseStandard = txtEnterpriseStandard.Text
             otherPropertyRights = txtOtherPropertyRights.Text
 
-            Dim propertyRight As Integer = 0
+            Dim propertyRight As Long = 0
 
-            ' Each value goes through CInt, so every non-empty component must hold text that
-            ' converts to an Integer.
+            ' Each value goes through CLng, so every non-empty component must hold text that
+            ' converts to a Long, as the ten digits the key filter allows do.
             If Not IsEmpty(InternationalStandard) Then
-                propertyRight = propertyRight + CInt(InternationalStandard)
+                propertyRight = propertyRight + CLng(InternationalStandard)
             End If
             If Not IsEmpty(NationalStandard) Then
-                propertyRight = propertyRight + CInt(NationalStandard)
+                propertyRight = propertyRight + CLng(NationalStandard)
             End If
             If Not IsEmpty(OccupationStandard) Then
-                propertyRight = propertyRight + CInt(OccupationStandard)
+                propertyRight = propertyRight + CLng(OccupationStandard)
             End If
 
             If Not IsEmpty(localStandard) Then
-                propertyRight = propertyRight + CInt(localStandard)
+                propertyRight = propertyRight + CLng(localStandard)
             End If
             If Not IsEmpty(enterpriseStandard) Then
-                propertyRight = propertyRight + CInt(enterpriseStandard)
+                propertyRight = propertyRight + CLng(enterpriseStandard)
             End If
 
             If Not IsEmpty(otherPropertyRights) Then
-                propertyRight = propertyRight + CInt(otherPropertyRights)
+                propertyRight = propertyRight + CLng(otherPropertyRights)
             End If
             txtPropertyRight.Text = CStr(propertyRight)
 
