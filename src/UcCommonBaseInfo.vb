@@ -352,11 +352,12 @@ Partial Public Class UcCommonBaseInfo
 
 
             '初始化保密期限
-            If Not IsEmpty(g_ProjectBasicInfo.SecrecyTerm) Then
-                ' CInt raises an error on non-numeric bookmark text, and so does a value outside
-                ' the control's Minimum or Maximum. Either one jumps to the Catch, so the text
-                ' boxes below stay as they were. CInt rounds halves to even, so "2.5" becomes 2.
-                Me.nudSecrecyTerm.Value = CInt(g_ProjectBasicInfo.SecrecyTerm)
+            Dim term As Decimal
+            If Not IsEmpty(g_ProjectBasicInfo.SecrecyTerm) AndAlso Decimal.TryParse(g_ProjectBasicInfo.SecrecyTerm, term) Then
+                ' Non-numeric bookmark text is treated like an empty one, and a value outside the
+                ' control's Minimum or Maximum is clamped to that limit. CInt rounds halves to
+                ' even, so "2.5" becomes 2.
+                Me.nudSecrecyTerm.Value = CInt(Math.Max(Me.nudSecrecyTerm.Minimum, Math.Min(Me.nudSecrecyTerm.Maximum, term)))
             Else
                 Me.nudSecrecyTerm.Value = 0
             End If
