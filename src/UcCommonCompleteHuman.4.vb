@@ -11,8 +11,8 @@ Partial Public Class UcCommonCompleteHuman
     ''' <summary>
     ''' Loads one grid row for each Word table in range whose row 1, cell 7 is not empty. Word table
     ''' rows and cells are 1-based. Any exception, such as a table with fewer rows or cells than are
-    ''' read here, ends the load silently and keeps the rows added so far. The counts at the end are
-    ''' then left unchanged.
+    ''' read here, ends the load silently and keeps the rows added so far. The counts are then set
+    ''' from the rows added so far.
     ''' </summary>
     Private Sub init()
         Try
@@ -98,6 +98,8 @@ Partial Public Class UcCommonCompleteHuman
             ' maxRowIndex is set to the row count, which is one past the last valid index.
             maxRowIndex = DataGridView1.Rows.Count
         Catch ex As Exception
+            Me.initRowsCount = Me.DataGridView1.Rows.Count
+            maxRowIndex = DataGridView1.Rows.Count
         End Try
     End Sub
 
