@@ -88,8 +88,8 @@ Public Class UcCommonCompleteUnit
                     DataGridView1.Rows(iIndex).Cells(11).Value = filterWordTableText(UnitTable.Rows(7).Cells(1).Range.Text)
                     DataGridView1.Rows(iIndex).Cells(12).Value = filterWordTableText(UnitTable.Rows(1).Cells(5).Range.Text)
                     DataGridView1.Rows(iIndex).Cells(13).Value = filterWordTableText(UnitTable.Rows(2).Cells(5).Range.Text)
+                    iIndex += 1
                 End If
-                iIndex += 1
             Next
             ' The handler uses neither argument. Calling it with Nothing loads the current row
             ' into the text boxes, or clears them when the grid is empty.
@@ -100,6 +100,8 @@ Public Class UcCommonCompleteUnit
             ' Add numbers new rows from here. With 3 rows loaded, the first Add shows rank 4.
             maxRowIndex = DataGridView1.Rows.Count
         Catch ex As Exception
+            initRowsCount = DataGridView1.Rows.Count
+            maxRowIndex = DataGridView1.Rows.Count
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "提示")
         End Try
     End Sub
