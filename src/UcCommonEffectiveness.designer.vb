@@ -406,7 +406,7 @@ Partial Class UcCommonEffectiveness
         Me.txt2011C1.ForeColor = System.Drawing.Color.Purple
         Me.txt2011C1.Location = New System.Drawing.Point(145, 99)
         Me.txt2011C1.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.txt2011C1.MaxLength = 500
+        Me.txt2011C1.MaxLength = 13
         Me.txt2011C1.Multiline = True
         Me.txt2011C1.Name = "txt2011C1"
         Me.txt2011C1.ShortcutsEnabled = False
