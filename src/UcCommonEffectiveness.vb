@@ -437,9 +437,9 @@ Public Class UcCommonEffectiveness
     Private Sub txtBenefit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBenefit.Click
         If Not selCtrl Is Nothing And selCtrl IsNot txtBenefit Then
             selCtrl.TextAlign = HorizontalAlignment.Right
-            selCtrl = Nothing
         End If
         CheckTxtStrIsDecimal()
+        selCtrl = Nothing
         GetAllSum()
     End Sub
 
