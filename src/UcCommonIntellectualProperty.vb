@@ -233,7 +233,7 @@ Public Class UcCommonIntellectualProperty
 
     Public Sub MoveDown() Implements IUserControl.MoveDown
         ' GetLastRow gives the index of the last visible row, so the bottom row cannot move down.
-        If selectedIndex = DataGridView1.Rows.GetLastRow(DataGridViewElementStates.Visible) Then Exit Sub
+        If selectedIndex >= DataGridView1.Rows.GetLastRow(DataGridViewElementStates.Visible) Then Exit Sub
         MoveRow(selectedIndex, selectedIndex + 1)
     End Sub
 
@@ -246,7 +246,7 @@ Public Class UcCommonIntellectualProperty
         DataGridView1.Rows.Clear()
         selectedIndex = 0
         ' Any exception ends the read and is swallowed. Rows added so far stay, and initRowsCount
-        ' and maxRowIndex keep their earlier values.
+        ' and maxRowIndex match them.
         Try
             Dim pagesNum As Integer = 0
             For Each table As Word.Table In range.Tables
@@ -277,6 +277,8 @@ Public Class UcCommonIntellectualProperty
             ' Add numbers new rows from here, starting one past the loaded count.
             maxRowIndex = DataGridView1.Rows.Count
         Catch ex As Exception
+            initRowsCount = DataGridView1.Rows.Count
+            maxRowIndex = DataGridView1.Rows.Count
         End Try
     End Sub
 
