@@ -60,7 +60,7 @@ Public Class UcCommonWinAward
         DataGridView1.Rows.Clear()
         selectedIndex = 0
         ' Any failure while reading stops filling part way and is swallowed. The counters then
-        ' keep their earlier values.
+        ' match the rows read so far.
         Try
             Dim i As Integer = 0
             For Each aTable In range.Tables
@@ -84,6 +84,8 @@ Public Class UcCommonWinAward
             initRowsCount = DataGridView1.Rows.Count
             maxRowIndex = DataGridView1.Rows.Count
         Catch ex As Exception
+            initRowsCount = DataGridView1.Rows.Count
+            maxRowIndex = DataGridView1.Rows.Count
         End Try
     End Sub
 
