@@ -89,7 +89,7 @@ Public Class UcGuideStudentsInfo
             txtPHDReading.Text = g_GuideStudentsInfo.PHDReading
             txtMasterReading.Text = g_GuideStudentsInfo.MasterReading
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
