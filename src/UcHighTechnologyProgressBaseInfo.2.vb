@@ -692,10 +692,10 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         ' another does not close the panel early. The total field itself is not in this test, so
         ' leaving it also recomputes.
         If txtInternationalStandard.ContainsFocus = False And txtNationalStandard.ContainsFocus = False And txtOccupationStandard.ContainsFocus = False And txtLocalStandard.ContainsFocus = False And txtEnterpriseStandard.ContainsFocus = False And txtOtherPropertyRights.ContainsFocus = False Then
-            ' CInt raises on non-numeric text, so this relies on the KeyPress filters having kept
-            ' each field to whole numbers. Empty fields count as zero.
+            ' CLng raises on non-numeric text, so this relies on the KeyPress filters having kept
+            ' each field to whole numbers of up to ten digits. Empty fields count as zero.
             Dim strCountry, strProvin, strIndustry, strCity, strFirm, strOtherPropertyRights As String
-            Dim sum As Integer
+            Dim sum As Long
             strCountry = txtInternationalStandard.Text
             strProvin = txtNationalStandard.Text
             strIndustry = txtOccupationStandard.Text
@@ -704,22 +704,22 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
             strOtherPropertyRights = txtOtherPropertyRights.Text
             sum = 0
             If Not IsEmpty(strCountry) Then
-                sum = sum + CInt(strCountry)
+                sum = sum + CLng(strCountry)
             End If
             If Not IsEmpty(strProvin) Then
-                sum = sum + CInt(strProvin)
+                sum = sum + CLng(strProvin)
             End If
             If Not IsEmpty(strIndustry) Then
-                sum = sum + CInt(strIndustry)
+                sum = sum + CLng(strIndustry)
             End If
             If Not IsEmpty(strCity) Then
-                sum = sum + CInt(strCity)
+                sum = sum + CLng(strCity)
             End If
             If Not IsEmpty(strFirm) Then
-                sum = sum + CInt(strFirm)
+                sum = sum + CLng(strFirm)
             End If
             If Not IsEmpty(strOtherPropertyRights) Then
-                sum = sum + CInt(strOtherPropertyRights)
+                sum = sum + CLng(strOtherPropertyRights)
             End If
             ' Example: international 2, national 3, enterprise 1, the rest empty gives "6".
             txtPropertyRight.Text = CStr(sum)
