@@ -12,6 +12,7 @@ Public Class UcLessonsInfo
     Private selectedIndex As Integer
     Private maxRowIndex As Integer
     Private serialNo As Integer
+    Private insertFailed As Boolean
 
     ''' <summary>
     ''' The Word table holds five fixed data rows starting at row 3. Columns 1 to 3 hold name,
@@ -151,6 +152,7 @@ Public Class UcLessonsInfo
         If Check() Then
             ' 插入到Word中
             InsertToWord()
+            If insertFailed Then Return False
 
             ' 取消编辑状态
             Cancel()
@@ -189,6 +191,10 @@ Public Class UcLessonsInfo
         Dim i As Integer
         Dim serialNo, lessonName As String
 
+        If DataGridView1.Rows.Count > tableMaxRowCount Then
+            MsgBox("最多只能填写" & tableMaxRowCount & "条。", MsgBoxStyle.OkOnly, "提示")
+            Return False
+        End If
         ' Only the course name is required. Teaching object and hours may be blank.
         For i = 0 To DataGridView1.Rows.Count - 1
             serialNo = DataGridView1.Rows(i).Cells(0).Value
@@ -262,6 +268,7 @@ Public Class UcLessonsInfo
 
     ' 插入到Word
     Private Sub InsertToWord()
+        insertFailed = False
         Try
             If True = doOpenConn() Then
 
@@ -319,6 +326,7 @@ Public Class UcLessonsInfo
             End If
 
         Catch ex As Exception
+            insertFailed = True
             MsgBox("UcLessonsInfo-insertWord" + ex.Message)
         End Try
     End Sub
