@@ -426,8 +426,11 @@ Partial Public Class UcNomineeInfo
     ''' to the user, and the connection is closed in every case.
     ''' </summary>
     Private Sub InsertToWord()
+        Dim _tran As SQLiteTransaction = Nothing
         Try
             If DBHelper.doOpenConn Then
+
+                _tran = DBHelper.GetConn().BeginTransaction()
 
                 Dim _delCmd As SQLiteCommand
 
@@ -437,7 +440,7 @@ Partial Public Class UcNomineeInfo
                 Dim _deleteSql1 = "DELETE FROM ts_nominee_info"
 
                 ' All existing rows are removed before the insert, so ts_nominee_info holds one
-                ' row at most. If a later statement throws, the delete is already applied.
+                ' row at most. If a later statement throws, the transaction is rolled back.
                 _delCmd = New SQLiteCommand(_deleteSql1, DBHelper.GetConn())
                 _delCmd.ExecuteNonQuery()
 
@@ -519,11 +522,14 @@ Partial Public Class UcNomineeInfo
                 ' block closes that connection.
                 InsertToWordOfResume()
 
+                _tran.Commit()
+
             End If
         Catch ex As Exception
             alertMsg(ex.Message, "提示")
         Finally
             ' This runs even when doOpenConn returned False and nothing was written.
+            If _tran IsNot Nothing Then _tran.Dispose()
             DBHelper.CloseConn()
         End Try
     End Sub
