@@ -147,7 +147,8 @@ Partial Public Class UcNomineeInfo
                     "FROM 'ts_nominee_resume' order by id"
                 Dim cmd As SQLite.SQLiteCommand
                 cmd = New SQLite.SQLiteCommand(sql, DBHelper.GetConn)
-                Dim r As SQLite.SQLiteDataReader = cmd.ExecuteReader()
+                Using cmd
+                Using r As SQLite.SQLiteDataReader = cmd.ExecuteReader()
                 While r.Read
                     ' A NULL id makes CInt throw, which ends the loop and goes to the message
                     ' below. An id outside 1 to 5 matches no Case in the setters, so that row is
@@ -163,6 +164,8 @@ Partial Public Class UcNomineeInfo
                     setTxtWorkTitleName(index, r.Item("work_title_name").ToString())
                 End While
                 r.Close()
+                End Using
+                End Using
 
             End If
         Catch ex As Exception
