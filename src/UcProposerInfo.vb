@@ -66,6 +66,11 @@ Public Class UcProposerInfo
     ' 添加一行空的数据
     Public Function Add() As Boolean Implements IUserControl.Add
 
+        If DataGridView1.Rows.Count >= tableMaxRowCount Then
+            MsgBox("提名人最多只能有" & tableMaxRowCount & "个。", MsgBoxStyle.OkOnly, "提示")
+            Return False
+        End If
+
         maxRowIndex += 1
         ' Only the serial number is set. The other cells start empty and are filled through the
         ' text boxes' TextChanged handlers.
@@ -445,9 +450,11 @@ Public Class UcProposerInfo
         Dim sex As String
         Dim sqlStrDel As String
         Dim commandDel As SQLiteCommand
+        Dim trans As SQLiteTransaction = Nothing
 
         Try
             If (DBHelper.doOpenConn() = True) Then
+                trans = DBHelper.GetConn().BeginTransaction()
                 ' 先删除
                 sqlStrDel = "delete from ts_proposer_info"
                 commandDel = New SQLiteCommand(sqlStrDel, DBHelper.GetConn())
@@ -500,10 +507,16 @@ Public Class UcProposerInfo
                     table.Cell(tableRowStart + i, 6).Range.Text = mobieNo
                 Next
 
-                DBHelper.CloseConn()
+                trans.Commit()
+                trans = Nothing
             End If
         Catch ex As Exception
+            If trans IsNot Nothing Then
+                trans.Rollback()
+            End If
             MsgBox(ex.Message)
+        Finally
+            DBHelper.CloseConn()
         End Try
 
     End Sub
