@@ -620,15 +620,15 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
             Dim local As String = txtLocalStandard.Text
             Dim locEnter As String = txtEnterpriseStandard.Text
             Dim otherPropertyRights As String = txtOtherPropertyRights.Text
-            Dim intProjectRight As Integer = 0
+            Dim intProjectRight As Long = 0
             ' An empty category counts as zero. For example, 2, empty, 3, empty, empty, 1 gives a
             ' total of 6.
-            If IsEmpty(intNational) = False Then intProjectRight += CInt(intNational)
-            If IsEmpty(internat) = False Then intProjectRight += CInt(internat)
-            If IsEmpty(intSector) = False Then intProjectRight += CInt(intSector)
-            If IsEmpty(local) = False Then intProjectRight += CInt(local)
-            If IsEmpty(locEnter) = False Then intProjectRight += CInt(locEnter)
-            If IsEmpty(otherPropertyRights) = False Then intProjectRight += CInt(otherPropertyRights)
+            If IsEmpty(intNational) = False Then intProjectRight += CLng(intNational)
+            If IsEmpty(internat) = False Then intProjectRight += CLng(internat)
+            If IsEmpty(intSector) = False Then intProjectRight += CLng(intSector)
+            If IsEmpty(local) = False Then intProjectRight += CLng(local)
+            If IsEmpty(locEnter) = False Then intProjectRight += CLng(locEnter)
+            If IsEmpty(otherPropertyRights) = False Then intProjectRight += CLng(otherPropertyRights)
 
             ' This is the only place that writes a number into txtPropertyRight, because its
             ' KeyPress handler swallows every key except Backspace.
