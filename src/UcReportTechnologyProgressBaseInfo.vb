@@ -649,37 +649,36 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
             number4 = txtLocalStandard.Text
             number5 = txtEnterpriseStandard.Text
             number6 = txtOtherPropertyRights.Text
-            Dim sum As Integer = 0
+            Dim sum As Long = 0
             ' A box for which IsEmpty holds adds nothing. For example, 2, 0, empty, 1, empty and 3
             ' give a total of 6.
             If Not IsEmpty(number1) Then
-                ' CInt throws on text that is not a number, and an Integer sum past its range
-                ' raises an overflow. The six boxes must therefore hold small whole numbers when
-                ' focus leaves them.
-                sum += CInt(number1)
+                ' CLng throws on text that is not a number, so the six boxes must hold whole numbers
+                ' when focus leaves them. A Long holds the ten digits the key filter allows.
+                sum += CLng(number1)
             End If
 
             If Not IsEmpty(number2) Then
-                sum += CInt(number2)
+                sum += CLng(number2)
             End If
 
             If Not IsEmpty(number3) Then
-                sum += CInt(number3)
+                sum += CLng(number3)
             End If
 
             If Not IsEmpty(number4) Then
-                sum += CInt(number4)
+                sum += CLng(number4)
             End If
 
             If Not IsEmpty(number5) Then
-                sum += CInt(number5)
+                sum += CLng(number5)
             End If
 
             If Not IsEmpty(number6) Then
-                sum += CInt(number6)
+                sum += CLng(number6)
             End If
 
-            ' The Integer sum becomes the box text by implicit conversion. This handler is the
+            ' The Long sum becomes the box text by implicit conversion. This handler is the
             ' only place in this class that writes a non-empty total.
             txtPropertyRight.Text = sum
             pnlStandard.Hide()
