@@ -19,6 +19,7 @@ Public Class UcTeachResults
     Private tableRowStart As Integer = 20  ' 表格插入点的行
     Private table As Word.Table
     Private range As BookMarksRange
+    Private insertSucceeded As Boolean ' 最近一次写入是否成功
 
     Public Sub New()
         ' 此调用是 Windows 窗体设计器所必需的。
@@ -151,8 +152,9 @@ Public Class UcTeachResults
     Public Function Save() As Boolean Implements IUserControl.Save
         If Check() Then
             InsertToWord()
+            ' InsertToWord reports its own errors; on failure the grid keeps the unsaved edits.
+            If Not insertSucceeded Then Return False
             ' Reloading after the write disables editing and shows the stored ids 1..n.
-            ' InsertToWord reports its own errors, so the result depends only on Check.
             Cancel()
             Return True
         Else
@@ -273,13 +275,16 @@ Public Class UcTeachResults
 
     Private Sub InsertToWord()
         '插入word
+        insertSucceeded = False
+        Dim tran As SQLiteTransaction = Nothing
         Try
             If doOpenConn() Then
+                tran = DBHelper.GetConn().BeginTransaction()
                 'S1. 先删除数据库里的原数据
                 Dim sql1 = "DELETE FROM tt_teach_results WHERE type=@docType"
                 Dim command1 As SQLiteCommand
                 Dim pa As New SQLiteParameter("@docType", g_docType)
-                command1 = New SQLiteCommand(sql1, DBHelper.GetConn())
+                command1 = New SQLiteCommand(sql1, DBHelper.GetConn(), tran)
                 command1.Parameters.Add(pa)
                 command1.ExecuteNonQuery()
 
@@ -299,7 +304,7 @@ Public Class UcTeachResults
                 Dim dgv As DataGridView = DataGridView1
                 Dim rowCount As Integer = dgv.Rows.Count
 
-                Dim rcmd = New SQLiteCommand(sql, DBHelper.GetConn())
+                Dim rcmd = New SQLiteCommand(sql, DBHelper.GetConn(), tran)
 
                 For ir = 0 To rowCount - 1
                     Dim teachResultsName As String = DataGridView1.Rows(ir).Cells(1).Value
@@ -326,9 +331,19 @@ Public Class UcTeachResults
                     table.Cell(tableRowStart + ir, 5).Range.Text = awardUnit
                 Next
 
+                tran.Commit()
+                tran = Nothing
+                insertSucceeded = True
+
                 CloseConn()
             End If
         Catch ex As Exception
+            If tran IsNot Nothing Then
+                Try
+                    tran.Rollback()
+                Catch
+                End Try
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub
