@@ -17,6 +17,7 @@ Public Class UcTextBookInfo
     ''' </summary>
     Private tableRowStart As Integer = 13
     Private wordTable As Table
+    Private insertOk As Boolean = True
 
     Private markRange As BookMarksRange
 
@@ -172,6 +173,9 @@ Public Class UcTextBookInfo
         End If
 
         InsertToWord()
+        If Not insertOk Then
+            Return False
+        End If
 
         Cancel()
 
@@ -223,6 +227,10 @@ Public Class UcTextBookInfo
     Private Function Check() As Boolean
         '提示输入错误信息  
         Dim s, s2, s3, s4 As String
+        If DataGridView1.Rows.Count > tableMaxRowCount Then
+            MsgBox("最多只能填写" & tableMaxRowCount & "条。", MsgBoxStyle.OkOnly, "提示")
+            Return False
+        End If
         For i As Integer = 0 To DataGridView1.Rows.Count - 1 - 0
             s = DataGridView1.Rows(i).Cells(0).Value
             s2 = DataGridView1.Rows(i).Cells(2).Value
@@ -336,9 +344,12 @@ Public Class UcTextBookInfo
     ''' <remarks></remarks>
     Private Sub InsertToWord()
 
+        Dim trans As SQLiteTransaction = Nothing
+        insertOk = True
         Try
             ' ''打开数据库
             If DBHelper.doOpenConn Then
+                trans = DBHelper.GetConn.BeginTransaction()
 
                 'word
                 '先清空原数据
@@ -404,10 +415,14 @@ Public Class UcTextBookInfo
                     wordTable.Cell(tableRowStart + i, 4).Range.Text = CStr(publisher)
                     wordTable.Cell(tableRowStart + i, 5).Range.Text = CStr(publish_date)
                 Next
+                trans.Commit()
+                trans = Nothing
                 DBHelper.CloseConn()
             End If
 
         Catch ex As Exception
+            insertOk = False
+            If trans IsNot Nothing Then trans.Rollback()
             MsgBox("UcTextBookInfo-insert" & ex.Message)
         End Try
 
