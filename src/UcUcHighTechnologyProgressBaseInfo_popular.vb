@@ -44,6 +44,8 @@ Public Class UcUcHighTechnologyProgressBaseInfo_popular
         While sdr.Read
             sourceName = sdr.Item("source_name").ToString
         End While
+        sdr.Close()
+        cmd.Dispose()
 
         Return sourceName
     End Function
@@ -101,9 +103,9 @@ Public Class UcUcHighTechnologyProgressBaseInfo_popular
                     ' source_code holds comma-separated codes. For example, "A1,D1" becomes
                     ' "A1-name;D1-name;" using the CODE names.
                     Dim sourceCode As String = sdr.Item("source_code").ToString
-                    ' An empty source_code still splits into one empty element, so txtSource is
-                    ' never left empty by this loop.
-                    Dim arrStr() As String = sourceCode.Split(","c)
+                    ' Empty elements are dropped, so an empty source_code leaves txtSource empty
+                    ' and Check rejects it.
+                    Dim arrStr() As String = sourceCode.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
 
                     Dim str_source As String = ""
                     For Each str As String In arrStr
@@ -156,10 +158,15 @@ Public Class UcUcHighTechnologyProgressBaseInfo_popular
     End Sub
 
     Public Function Save() As Boolean Implements IUserControl.Save
-        ' InsertToWord reports no failure, so True means only that Check passed.
+        ' True means Check passed and InsertToWord raised no error.
         If Check() Then
             '写入文档
-            InsertToWord()
+            Try
+                InsertToWord()
+            Catch ex As Exception
+                MsgBox(ex.Message & "")
+                Return False
+            End Try
             '关闭编辑状态
             Me.Cancel()
 
@@ -440,6 +447,7 @@ Public Class UcUcHighTechnologyProgressBaseInfo_popular
 
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private table As Microsoft.Office.Interop.Word.Table
