@@ -120,6 +120,7 @@ Module UtilsModule
     ''' children.
     ''' </summary>
     Sub getNode(sqlTag As String, tv As TreeView, Optional likeParm As String = Nothing, Optional hasSubNode As Boolean = False)
+        Dim rdX As SQLiteDataReader = Nothing
         Try
             tv.BeginUpdate()
             tv.Nodes.Clear()
@@ -146,7 +147,7 @@ Module UtilsModule
             ' This connection is opened once and shared by the recursive getSubNode calls, which
             ' never open or close it. The Finally block closes it after the whole tree is built.
             DBHelper.OpenConn()
-            Dim rdX As SQLiteDataReader = cmd.ExecuteReader()
+            rdX = cmd.ExecuteReader()
             While rdX.Read()
                 Dim code As String = Trim(CStr(rdX("CODE"))), name As String = CStr(rdX("NAME"))
                 Dim nodeTxt As String = code & "-" & name
@@ -157,11 +158,13 @@ Module UtilsModule
                     node.Tag = name
                 End If
             End While
-            rdX.Close()
-            tv.EndUpdate()
         Catch ex As Exception
             MsgBox(ex.Message, , "提示")
         Finally
+            If rdX IsNot Nothing Then
+                rdX.Close()
+            End If
+            tv.EndUpdate()
             DBHelper.CloseConn()
         End Try
     End Sub
