@@ -186,6 +186,10 @@ Public Class UcProject
         ' Rows are checked top to bottom and fields left to right. The first empty or badly
         ' formatted field stops the check, selects that row, reloads the boxes and focuses the
         ' matching box.
+        If DataGridView1.Rows.Count > tableMaxRowCount Then
+            MsgBox("项目数量不能超过" & tableMaxRowCount & "个。", MsgBoxStyle.OkOnly, "提示")
+            Return False
+        End If
         For i = 0 To DataGridView1.Rows.Count - 1
             id = CStr(DataGridView1.Rows(i).Cells(0).Value)
             projectName = DataGridView1.Rows(i).Cells(1).Value
@@ -292,6 +296,8 @@ Public Class UcProject
         While dr.Read
             sourceName = dr("source_name").ToString
         End While
+        dr.Close()
+        codeCmd.Dispose()
 
         Return sourceName
     End Function
@@ -351,8 +357,10 @@ Public Class UcProject
         Dim strDataSql As String
         Dim dgv As DataGridView
         Dim rowCount As Integer
+        Dim trans As SQLiteTransaction = Nothing
         Try
             If DBHelper.doOpenConn Then
+                trans = DBHelper.GetConn.BeginTransaction()
                 ' Every stored row is deleted and then reinserted from the grid. The grid is the
                 ' only source of truth at save time, and rows removed with Del simply are not
                 ' written back.
@@ -409,9 +417,14 @@ Public Class UcProject
                     End If
                     table.Cell(tableRowStart + i, 6).Range.Text = projectRanking
                 Next
+                trans.Commit()
+                trans = Nothing
                 DBHelper.CloseConn()
             End If
         Catch ex As Exception
+            If trans IsNot Nothing Then
+                trans.Rollback()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub
