@@ -242,11 +242,11 @@ Partial Public Class UcHighPatentBaseInfo
             lblSourceCode.Text = GetBookmarkContent("任务来源代码")
             lblIndustryCode.Text = GetBookmarkContent("所属国民经济行业代码")
             lblSecrecyLevelCode.Text = GetBookmarkContent("项目密级代码")
-            If Not IsEmpty(g_ProjectBasicInfo.SecrecyTerm) Then
-                ' CDec throws on a non-numeric term, and NumericUpDown.Value throws when the value
-                ' lies outside Minimum and Maximum. Either case lands in the empty Catch and skips
-                ' every text box below, though the code labels above are already set.
-                nudSecrecyTerm.Value = CDec(g_ProjectBasicInfo.SecrecyTerm)
+            Dim term As Decimal
+            If Not IsEmpty(g_ProjectBasicInfo.SecrecyTerm) AndAlso Decimal.TryParse(g_ProjectBasicInfo.SecrecyTerm, term) Then
+                ' A non-numeric term counts as empty, and one outside Minimum and Maximum is held
+                ' to that limit, so the text boxes below are still filled.
+                nudSecrecyTerm.Value = Math.Max(nudSecrecyTerm.Minimum, Math.Min(nudSecrecyTerm.Maximum, term))
             Else
                 nudSecrecyTerm.Value = 0
             End If

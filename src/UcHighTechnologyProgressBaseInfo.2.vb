@@ -65,8 +65,9 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
             lblAwardClsCode.Text = GetBookmarkContent("奖励类别代码")
 
             '初始化保密期限
-            If Not IsEmpty(g_ProjectBasicInfo.SecrecyTerm) Then
-                nudSecrecyTerm.Value = CInt(g_ProjectBasicInfo.SecrecyTerm)
+            Dim term As Decimal
+            If Not IsEmpty(g_ProjectBasicInfo.SecrecyTerm) AndAlso Decimal.TryParse(g_ProjectBasicInfo.SecrecyTerm, term) Then
+                nudSecrecyTerm.Value = CInt(Math.Max(nudSecrecyTerm.Minimum, Math.Min(nudSecrecyTerm.Maximum, term)))
             Else
                 nudSecrecyTerm.Value = 0
             End If

@@ -58,8 +58,9 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
             lblCountryReviewGroup.Text = GetBookmarkContent("国家奖学科评审组代码")
 
             '初始化保密期限
-            If Not IsEmpty(g_ProjectBasicInfo.SecrecyTerm) Then
-                nudSecrecyTerm.Value = CInt(g_ProjectBasicInfo.SecrecyTerm)
+            Dim term As Decimal
+            If Not IsEmpty(g_ProjectBasicInfo.SecrecyTerm) AndAlso Decimal.TryParse(g_ProjectBasicInfo.SecrecyTerm, term) Then
+                nudSecrecyTerm.Value = CInt(Math.Max(nudSecrecyTerm.Minimum, Math.Min(nudSecrecyTerm.Maximum, term)))
             Else
                 nudSecrecyTerm.Value = 0
             End If
