@@ -615,13 +615,13 @@ Partial Public Class UcHighNaturalScienceBaseInfo
             Dim localStandard As String = txtLocalStandard.Text
             Dim enterpriseStandard As String = txtEnterpriseStandard.Text
             Dim otherPropertyRights As String = txtOtherPropertyRights.Text
-            Dim num As Integer = 0
-            If Not IsEmpty(internationalStandard) Then num += CInt(internationalStandard)
-            If Not IsEmpty(nationStandard) Then num += CInt(nationStandard)
-            If Not IsEmpty(occupationStandard) Then num += CInt(occupationStandard)
-            If Not IsEmpty(localStandard) Then num += CInt(localStandard)
-            If Not IsEmpty(enterpriseStandard) Then num += CInt(enterpriseStandard)
-            If Not IsEmpty(otherPropertyRights) Then num += CInt(otherPropertyRights)
+            Dim num As Long = 0
+            If Not IsEmpty(internationalStandard) Then num += CLng(internationalStandard)
+            If Not IsEmpty(nationStandard) Then num += CLng(nationStandard)
+            If Not IsEmpty(occupationStandard) Then num += CLng(occupationStandard)
+            If Not IsEmpty(localStandard) Then num += CLng(localStandard)
+            If Not IsEmpty(enterpriseStandard) Then num += CLng(enterpriseStandard)
+            If Not IsEmpty(otherPropertyRights) Then num += CLng(otherPropertyRights)
             txtPropertyRight.Text = CStr(num)
             pnlStandard.Hide()
         End If
