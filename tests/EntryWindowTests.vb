@@ -188,6 +188,14 @@ Public Class EntryWindowTests
                 Assert.Equal("11", filterWordTableText(table.Rows(1).Cells(5).Range.Text))
                 Assert.Equal("1", filterWordTableText(table.Rows(2).Cells(5).Range.Text))
             Next
+            ' A unit table whose rank was emptied in Word is skipped and the next one still loads.
+            Dim first = New BookMarksRange("七、完成单位情况表", "八、推荐单位意见").Tables()(1)
+            first.Cell(2, 2).Range.Text = ""
+            Using dialogs As New Dialogs()
+                unit.Cancel()
+                Assert.Empty(dialogs.Messages)
+            End Using
+            Assert.Equal("单位2", unit.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single().Cells(1).Value)
         Finally
             CloseWindow(form)
         End Try
@@ -211,6 +219,33 @@ Public Class EntryWindowTests
             info.txtChineseName.Focus()
             Assert.False(info.pnlStandard.Visible)
             Assert.Equal("4", info.txtPropertyRight.Text)
+            ' The key filter lets a box take ten digits.
+            info.txtPropertyRight.Focus()
+            Raise(info.txtPropertyRight, "OnClick")
+            info.txtNationalStandard.Focus()
+            info.txtNationalStandard.Text = "9999999999"
+            Using dialogs As New Dialogs()
+                info.txtChineseName.Focus()
+            End Using
+            Assert.Equal("10000000003", info.txtPropertyRight.Text)
+        Finally
+            CloseWindow(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptiedYearlyAmountCountsAsZeroWhenTheBenefitBoxIsClicked()
+        Dim doc = OpenTemplate("2")
+        Call New PeltaFenCom().test2(doc, "2")
+        Dim form As FrmRecommendation = g_form
+        Try
+            form.tvContent.SelectedNode = AllNodes(form.tvContent.Nodes).First(Function(n) n.Text = "经济效益")
+            Dim effect As UcCommonEffectiveness = form.pnlContent.Controls(0)
+            form.btnEdit.PerformClick()
+            Raise(effect.txt2011C1, "OnClick")
+            effect.txt2011C1.Text = ""
+            Raise(effect.txtBenefit, "OnClick")
+            Assert.Equal("0.00", effect.txt2011C1.Text)
         Finally
             CloseWindow(form)
         End Try

@@ -97,6 +97,26 @@ Public Class ProtectionTests
         Assert.Equal("北京大学", g_ProjectInfo.CompleteUnits.Single().Company)
     End Sub
 
+    <Fact>
+    Public Sub AFormWhosePartsCannotBeReadIsNotOfferedForLocking()
+        Dim doc = OpenTemplate("2")
+        FillRequiredParts(doc, "0001-201", "六、完成人情况表", "七、完成单位情况表", "八、推荐单位意见")
+        ' The heading that ends the units' part has lost its bookmark in Word.
+        Dim docFile = Path.Combine(doc.Path, doc.Name)
+        File.WriteAllText(docFile, File.ReadAllText(docFile).Replace("{八、推荐单位意见:八、推荐单位意见}", "八、推荐单位意见"))
+        g_doc = Word.Document.Open(docFile)
+        Dim asked As Form = Nothing
+        Using dialogs As New Dialogs()
+            dialogs.Answer(Sub(form)
+                               asked = form
+                               form.Close()
+                           End Sub)
+            Call New PeltaFenCom().CheckProtectionDoc("2")
+            Assert.Single(dialogs.Messages)
+        End Using
+        Assert.Null(asked)
+    End Sub
+
     Private Shared Sub FillRequiredParts(doc As Word.Document, recNo As String, humans As String, units As String, after As String)
         InputDocByBookmark("项目名称中文名", "新型复合材料")
         InputDocByBookmark("推荐号", recNo)
