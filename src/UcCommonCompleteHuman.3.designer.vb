@@ -1,4 +1,0 @@
-Partial Class UcCommonCompleteHuman
-    Inherits System.Windows.Forms.UserControl
-
-End Class
