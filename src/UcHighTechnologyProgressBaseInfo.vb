@@ -695,26 +695,26 @@ Partial Public Class UcHighTechnologyProgressBaseInfo
         If txtInternationalStandard.ContainsFocus = False And txtNationalStandard.ContainsFocus = False And txtOccupationStandard.ContainsFocus = False And txtLocalStandard.ContainsFocus = False And txtEnterpriseStandard.ContainsFocus = False And txtOtherPropertyRights.ContainsFocus = False Then
             ' CLng raises on non-numeric text, so this relies on the KeyPress filters having kept
             ' each field to whole numbers of up to ten digits. Empty fields count as zero.
-            Dim strCountry, strProvin, strIndustry, strCity, strFirm, strOtherPropertyRights As String
+            Dim strInternational, strNational, strIndustry, strLocal, strFirm, strOtherPropertyRights As String
             Dim sum As Long
-            strCountry = txtInternationalStandard.Text
-            strProvin = txtNationalStandard.Text
+            strInternational = txtInternationalStandard.Text
+            strNational = txtNationalStandard.Text
             strIndustry = txtOccupationStandard.Text
-            strCity = txtLocalStandard.Text
+            strLocal = txtLocalStandard.Text
             strFirm = txtEnterpriseStandard.Text
             strOtherPropertyRights = txtOtherPropertyRights.Text
             sum = 0
-            If Not IsEmpty(strCountry) Then
-                sum = sum + CLng(strCountry)
+            If Not IsEmpty(strInternational) Then
+                sum = sum + CLng(strInternational)
             End If
-            If Not IsEmpty(strProvin) Then
-                sum = sum + CLng(strProvin)
+            If Not IsEmpty(strNational) Then
+                sum = sum + CLng(strNational)
             End If
             If Not IsEmpty(strIndustry) Then
                 sum = sum + CLng(strIndustry)
             End If
-            If Not IsEmpty(strCity) Then
-                sum = sum + CLng(strCity)
+            If Not IsEmpty(strLocal) Then
+                sum = sum + CLng(strLocal)
             End If
             If Not IsEmpty(strFirm) Then
                 sum = sum + CLng(strFirm)

@@ -615,25 +615,25 @@ Partial Public Class UcReportTechnicalInventionBaseInfo
             And txtLocalStandard.ContainsFocus = False _
             And txtEnterpriseStandard.ContainsFocus = False _
             And txtOtherPropertyRights.ContainsFocus = False Then
-            Dim intNational As String = txtInternationalStandard.Text
-            Dim internat As String = txtNationalStandard.Text
-            Dim intSector As String = txtOccupationStandard.Text
+            Dim international As String = txtInternationalStandard.Text
+            Dim national As String = txtNationalStandard.Text
+            Dim occupation As String = txtOccupationStandard.Text
             Dim local As String = txtLocalStandard.Text
-            Dim locEnter As String = txtEnterpriseStandard.Text
+            Dim enterprise As String = txtEnterpriseStandard.Text
             Dim otherPropertyRights As String = txtOtherPropertyRights.Text
-            Dim intProjectRight As Long = 0
+            Dim projectRight As Long = 0
             ' An empty category counts as zero. For example, 2, empty, 3, empty, empty, 1 gives a
             ' total of 6.
-            If IsEmpty(intNational) = False Then intProjectRight += CLng(intNational)
-            If IsEmpty(internat) = False Then intProjectRight += CLng(internat)
-            If IsEmpty(intSector) = False Then intProjectRight += CLng(intSector)
-            If IsEmpty(local) = False Then intProjectRight += CLng(local)
-            If IsEmpty(locEnter) = False Then intProjectRight += CLng(locEnter)
-            If IsEmpty(otherPropertyRights) = False Then intProjectRight += CLng(otherPropertyRights)
+            If IsEmpty(international) = False Then projectRight += CLng(international)
+            If IsEmpty(national) = False Then projectRight += CLng(national)
+            If IsEmpty(occupation) = False Then projectRight += CLng(occupation)
+            If IsEmpty(local) = False Then projectRight += CLng(local)
+            If IsEmpty(enterprise) = False Then projectRight += CLng(enterprise)
+            If IsEmpty(otherPropertyRights) = False Then projectRight += CLng(otherPropertyRights)
 
             ' This is the only place that writes a number into txtPropertyRight, because its
             ' KeyPress handler swallows every key except Backspace.
-            txtPropertyRight.Text = CStr(intProjectRight)
+            txtPropertyRight.Text = CStr(projectRight)
             pnlStandard.Hide()
         End If
     End Sub

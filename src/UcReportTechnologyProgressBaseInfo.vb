@@ -643,40 +643,40 @@ Partial Public Class UcReportTechnologyProgressBaseInfo
         If txtInternationalStandard.ContainsFocus = False And txtNationalStandard.ContainsFocus = False And txtOccupationStandard.ContainsFocus = False And _
         txtLocalStandard.ContainsFocus = False And txtEnterpriseStandard.ContainsFocus = False And txtOtherPropertyRights.ContainsFocus = False Then
 
-            Dim number1, number2, number3, number4, number5, number6 As String
-            number1 = txtInternationalStandard.Text
-            number2 = txtNationalStandard.Text
-            number3 = txtOccupationStandard.Text
-            number4 = txtLocalStandard.Text
-            number5 = txtEnterpriseStandard.Text
-            number6 = txtOtherPropertyRights.Text
+            Dim international, national, occupation, local, enterprise, otherPropertyRights As String
+            international = txtInternationalStandard.Text
+            national = txtNationalStandard.Text
+            occupation = txtOccupationStandard.Text
+            local = txtLocalStandard.Text
+            enterprise = txtEnterpriseStandard.Text
+            otherPropertyRights = txtOtherPropertyRights.Text
             Dim sum As Long = 0
             ' A box for which IsEmpty holds adds nothing. For example, 2, 0, empty, 1, empty and 3
             ' give a total of 6.
-            If Not IsEmpty(number1) Then
+            If Not IsEmpty(international) Then
                 ' CLng throws on text that is not a number, so the six boxes must hold whole numbers
                 ' when focus leaves them. A Long holds the ten digits the key filter allows.
-                sum += CLng(number1)
+                sum += CLng(international)
             End If
 
-            If Not IsEmpty(number2) Then
-                sum += CLng(number2)
+            If Not IsEmpty(national) Then
+                sum += CLng(national)
             End If
 
-            If Not IsEmpty(number3) Then
-                sum += CLng(number3)
+            If Not IsEmpty(occupation) Then
+                sum += CLng(occupation)
             End If
 
-            If Not IsEmpty(number4) Then
-                sum += CLng(number4)
+            If Not IsEmpty(local) Then
+                sum += CLng(local)
             End If
 
-            If Not IsEmpty(number5) Then
-                sum += CLng(number5)
+            If Not IsEmpty(enterprise) Then
+                sum += CLng(enterprise)
             End If
 
-            If Not IsEmpty(number6) Then
-                sum += CLng(number6)
+            If Not IsEmpty(otherPropertyRights) Then
+                sum += CLng(otherPropertyRights)
             End If
 
             ' The Long sum becomes the box text by implicit conversion. This handler is the

@@ -1,7 +1,7 @@
 Imports Microsoft.Office.Interop
 
 ''' <summary>
-''' The entry windows (J2, J3) as the document's macros open them through PeltaFenCom.
+''' The entry windows as the document's macros open them through PeltaFenCom.
 ''' </summary>
 Public Class EntryWindowTests
 

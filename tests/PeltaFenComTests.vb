@@ -2,7 +2,7 @@ Imports Microsoft.Office.Core
 Imports Microsoft.Office.Interop
 
 ''' <summary>
-''' The toolbar (J1) and closing the document (J4), as the document's macros call PeltaFenCom, and
+''' The toolbar and closing the document, as the document's macros call PeltaFenCom, and
 ''' the document and base.db helpers they rest on.
 ''' </summary>
 Public Class PeltaFenComTests

@@ -3,7 +3,7 @@ Imports System.Xml.Serialization
 Imports Microsoft.Office.Interop
 
 ''' <summary>
-''' Checking, locking and unlocking a recommendation form (J5, J6) through PeltaFenCom.
+''' Checking, locking and unlocking a recommendation form through PeltaFenCom.
 ''' </summary>
 Public Class ProtectionTests
 
