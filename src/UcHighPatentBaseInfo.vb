@@ -191,7 +191,7 @@ Partial Public Class UcHighPatentBaseInfo
 
     ''' <summary>
     ''' init reads bookmarks, so the Word document must be reachable when the control is
-    ''' constructed; any load failure is swallowed there.
+    ''' constructed; any load failure is shown there.
     ''' </summary>
     Sub New()
         InitializeComponent()
@@ -201,9 +201,9 @@ Partial Public Class UcHighPatentBaseInfo
     End Sub
 
     ''' <summary>
-    ''' Fills g_ProjectBasicInfo from the bookmarks first, then copies it into the text boxes. The
-    ''' empty Catch lets one failing read or conversion silently stop everything after it. Because
-    ''' the text boxes are filled last, an error anywhere above leaves all of them at their designer
+    ''' Fills g_ProjectBasicInfo from the bookmarks first, then copies it into the text boxes. One
+    ''' failing read or conversion stops everything after it and shows its message. Because the
+    ''' text boxes are filled last, an error anywhere above leaves all of them at their designer
     ''' values.
     ''' </summary>
     Private Sub init()
@@ -278,7 +278,7 @@ Partial Public Class UcHighPatentBaseInfo
             ' re-check the matching tree nodes.
             g_multipleChooseStr = g_ProjectBasicInfo.Source
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "提示")
         End Try
     End Sub
 

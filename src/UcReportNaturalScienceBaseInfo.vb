@@ -170,8 +170,8 @@ Public Class UcReportNaturalScienceBaseInfo
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub init()
-        ' Any exception ends loading silently. Fields after the failing read keep their earlier
-        ' text.
+        ' Any exception ends loading and shows its message. Fields after the failing read keep
+        ' their earlier text.
         Try
             ' The shared g_ProjectBasicInfo is refreshed from the document first, and the text
             ' boxes are filled from it.
@@ -225,7 +225,7 @@ Public Class UcReportNaturalScienceBaseInfo
             g_multipleChooseStr = g_ProjectBasicInfo.Source
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
